@@ -1,8 +1,1343 @@
 Partial Public Class DBBarDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class idataDataTable
         Inherits Global.System.Data.TypedTableBase(Of idataRow)
+        
+        Private columnSSCC As Global.System.Data.DataColumn
+        
+        Private columnGS1 As Global.System.Data.DataColumn
+        
+        Private columnBest_before As Global.System.Data.DataColumn
+        
+        Private columnCount As Global.System.Data.DataColumn
+        
+        Private columnCountry As Global.System.Data.DataColumn
+        
+        Private columnDate As Global.System.Data.DataColumn
+        
+        Private columnLot As Global.System.Data.DataColumn
+        
+        Private columnProductVariant As Global.System.Data.DataColumn
+        
+        Private columnBatch_Numbers As Global.System.Data.DataColumn
+        
+        Private columnProduction_Date_ As Global.System.Data.DataColumn
+        
+        Private columnPackaging_Date_ As Global.System.Data.DataColumn
+        
+        Private columnExpiration_Date_ As Global.System.Data.DataColumn
+        
+        Private columnSerial_Number As Global.System.Data.DataColumn
+        
+        Private _columnHIBCC_Quantity__Date__Batch_and_Link As Global.System.Data.DataColumn
+        
+        Private columnQuantity_Each As Global.System.Data.DataColumn
+        
+        Private columnAdditional_Product_Identification As Global.System.Data.DataColumn
+        
+        Private columnCustomer_Part_Number As Global.System.Data.DataColumn
+        
+        Private columnMade_to_Order_Variation_Number As Global.System.Data.DataColumn
+        
+        Private columnSecondary_Serial_Number As Global.System.Data.DataColumn
+        
+        Private columnReference_to_Source_Entity As Global.System.Data.DataColumn
+        
+        Private columnGlobal_Document_Type_Identifier As Global.System.Data.DataColumn
+        
+        Private columnGLN_Extension_Component As Global.System.Data.DataColumn
+        
+        Private _columnGlobal_Coupon_Number__GCN_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Net_Weight_kg_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Length_1st_Dimension_m_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Width_Diameter_2nd_Dimension_m_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Depth_Thickness_Height_3rd_Dimension_m_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Area__square_m_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Net_Volume__lit_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Net_Volume___cubic_m_ As Global.System.Data.DataColumn
+        
+        Private columnProduct_Net_Weight_pounds As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Length1st_Dimension__inches_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Length1st_Dimension__feet_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Length1st_Dimension__yards_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_WidthDiameter2nd_Dimension_inches_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_WidthDiameter2nd_Dimension_feet_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_WidthDiameter2nd_Dimension_yards_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_DepthThicknessHeight3rd_Dimension_inches_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_DepthThicknessHeight3rd_Dimension_feet_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_DepthThickness3rd_Dimension_yards_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Weight__kg_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Length1st_Dimension__M_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_WidthDiameter2nd_Dimension__M_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_DepthThickness3rd_Dimension__M_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Area__Square_M_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Lit_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Cubic_M_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Weight__Pounds_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Length1st_Dimension_inches_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Length1st_Dimension_feet_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Length1st_Dimension__yards_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_WidthDiameter2nd_Dimension_inches_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_WidthDiameter2nd_Dimension_feet_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_WidthDiameter2nd_Dimension_yards_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_DepthThicknessHeight3rd_Dimension_inches_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_DepthThicknessHeight3rd_Dimension_feet_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_DepthThicknessHeight3rd_Dimension_yards_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Area__Square_Inches_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Area__Square_Feet_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Area__Square_Yards_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Area__Square_Inches_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Area__Square_Feet_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Area__Square_Yards_ As Global.System.Data.DataColumn
+        
+        Private _columnNet_Weight__Troy_Ounces_ As Global.System.Data.DataColumn
+        
+        Private _columnNet_WeightVolume__Ounces_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Volume__Quarts_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Volume__Gallons_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Quarts_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__U_S__Gallons_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Volume__Cubic_Inches_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Volume__Cubic_Feet_ As Global.System.Data.DataColumn
+        
+        Private _columnProduct_Volume__Cubic_Yards_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Cubic_Inches_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Cubic_Feet_ As Global.System.Data.DataColumn
+        
+        Private _columnContainer_Gross_Volume__Cubic_Yards_ As Global.System.Data.DataColumn
+        
+        Private _columnAmount_payable__local_currency_ As Global.System.Data.DataColumn
+        
+        Private _columnAmount_payable__with_ISO_currency_code_ As Global.System.Data.DataColumn
+        
+        Private _columnAmount_payable_per_single_item__local_currency_ As Global.System.Data.DataColumn
+        
+        Private _columnAmount_payable_per_single_item__with_ISO_currency_code_ As Global.System.Data.DataColumn
+        
+        Private columnCustomer_Purchase_Order_Number As Global.System.Data.DataColumn
+        
+        Private columnConsignment_Number As Global.System.Data.DataColumn
+        
+        Private columnBill_of_Lading_number As Global.System.Data.DataColumn
+        
+        Private columnRouting_code As Global.System.Data.DataColumn
+        
+        Private _columnShip_ToDeliver_To_Location_Code__Global_Location_Number_ As Global.System.Data.DataColumn
+        
+        Private _columnBill_ToInvoice_Location_Code__Global_Location_Number_ As Global.System.Data.DataColumn
+        
+        Private _columnPurchase_From_Location_Code__Global_Location_Number_ As Global.System.Data.DataColumn
+        
+        Private _columnShip_for_Deliver_for_or_Forward_to_Location_Code__Global_Location_Number_ As Global.System.Data.DataColumn
+        
+        Private _columnIdentification_of_a_physical_location__Global_Location_Number_ As Global.System.Data.DataColumn
+        
+        Private _columnShip_ToDeliver_To_Postal_Code__Single_Postal_Authority_ As Global.System.Data.DataColumn
+        
+        Private _columnShip_ToDeliver_To_Postal_Code__with_ISO_country_code_ As Global.System.Data.DataColumn
+        
+        Private _columnCountry_of_Origin__ISO_country_code_ As Global.System.Data.DataColumn
+        
+        Private columnCountry_or_countries_of_initial_processing As Global.System.Data.DataColumn
+        
+        Private columnCountry_of_processing As Global.System.Data.DataColumn
+        
+        Private columnCountry_of_disassembly As Global.System.Data.DataColumn
+        
+        Private columnCountry_of_full_process_chain As Global.System.Data.DataColumn
+        
+        Private _columnNATO_Stock_Number__NSN_ As Global.System.Data.DataColumn
+        
+        Private columnUNECE_Meat_Carcasses_and_cuts_classification As Global.System.Data.DataColumn
+        
+        Private columnexpiration_date_and_time As Global.System.Data.DataColumn
+        
+        Private columnActive_Potency As Global.System.Data.DataColumn
+        
+        Private columnProcessor_approval_ As Global.System.Data.DataColumn
+        
+        Private _columnRoll_Products__WidthLengthCore_DiameterDirectionSplices As Global.System.Data.DataColumn
+        
+        Private columnMobile_phone_identifier As Global.System.Data.DataColumn
+        
+        Private columnGlobal_Returnable_Asset_Identifier As Global.System.Data.DataColumn
+        
+        Private columnGlobal_Individual_Asset_Identifier As Global.System.Data.DataColumn
+        
+        Private columnPrice_per_Unit_of_Measure As Global.System.Data.DataColumn
+        
+        Private columnidentification_of_the_components_of_an_item As Global.System.Data.DataColumn
+        
+        Private columnInternational_Bank_Account_Number As Global.System.Data.DataColumn
+        
+        Private columnDatetime_of_production As Global.System.Data.DataColumn
+        
+        Private columnGlobal_Service_Relationship_Number As Global.System.Data.DataColumn
+        
+        Private columnPayment_slip_reference_number As Global.System.Data.DataColumn
+        
+        Private columnCoupon_Extended_Code_Number_System_and_Offer As Global.System.Data.DataColumn
+        
+        Private columnCoupon_Extended_Code_Number_System_Offer_End_of_Offer As Global.System.Data.DataColumn
+        
+        Private columnCoupon_Extended_Code_Number_System_preceded_by_0 As Global.System.Data.DataColumn
+        
+        Private _columnCoupon_code_ID__North_America_ As Global.System.Data.DataColumn
+        
+        Private columnExtended_Packaging_URL As Global.System.Data.DataColumn
+        
+        Private columnMutually_Agreed_Between_Trading_Partners As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes1 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes2 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes3 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes4 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes5 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes6 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes7 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes8 As Global.System.Data.DataColumn
+        
+        Private columnInternal_Company_Codes9 As Global.System.Data.DataColumn
+        
+        Private columnint As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "idata"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SSCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSSCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GS1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGS1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Best_beforeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBest_before
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LotColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLot
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProductVariantColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProductVariant
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Batch_NumbersColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatch_Numbers
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Production_Date_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProduction_Date_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Packaging_Date_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPackaging_Date_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Expiration_Date_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpiration_Date_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Serial_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerial_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _HIBCC_Quantity__Date__Batch_and_LinkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnHIBCC_Quantity__Date__Batch_and_Link
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Quantity_EachColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuantity_Each
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Additional_Product_IdentificationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAdditional_Product_Identification
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Customer_Part_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomer_Part_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Made_to_Order_Variation_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMade_to_Order_Variation_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Secondary_Serial_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecondary_Serial_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Reference_to_Source_EntityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReference_to_Source_Entity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Global_Document_Type_IdentifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGlobal_Document_Type_Identifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GLN_Extension_ComponentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLN_Extension_Component
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Global_Coupon_Number__GCN_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnGlobal_Coupon_Number__GCN_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Net_Weight_kg_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Net_Weight_kg_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Length_1st_Dimension_m_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Length_1st_Dimension_m_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Width_Diameter_2nd_Dimension_m_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Width_Diameter_2nd_Dimension_m_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Depth_Thickness_Height_3rd_Dimension_m_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Depth_Thickness_Height_3rd_Dimension_m_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Area__square_m_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Area__square_m_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Net_Volume__lit_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Net_Volume__lit_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Net_Volume___cubic_m_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Net_Volume___cubic_m_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Product_Net_Weight_poundsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProduct_Net_Weight_pounds
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Length1st_Dimension__inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Length1st_Dimension__inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Length1st_Dimension__feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Length1st_Dimension__feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Length1st_Dimension__yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Length1st_Dimension__yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_WidthDiameter2nd_Dimension_inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_WidthDiameter2nd_Dimension_inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_WidthDiameter2nd_Dimension_feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_WidthDiameter2nd_Dimension_feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_WidthDiameter2nd_Dimension_yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_WidthDiameter2nd_Dimension_yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_DepthThicknessHeight3rd_Dimension_inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_DepthThicknessHeight3rd_Dimension_inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_DepthThicknessHeight3rd_Dimension_feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_DepthThicknessHeight3rd_Dimension_feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_DepthThickness3rd_Dimension_yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_DepthThickness3rd_Dimension_yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Weight__kg_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Weight__kg_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Length1st_Dimension__M_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Length1st_Dimension__M_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_WidthDiameter2nd_Dimension__M_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_WidthDiameter2nd_Dimension__M_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_DepthThickness3rd_Dimension__M_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_DepthThickness3rd_Dimension__M_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Area__Square_M_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Area__Square_M_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Lit_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Lit_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Cubic_M_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Cubic_M_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Weight__Pounds_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Weight__Pounds_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Length1st_Dimension_inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Length1st_Dimension_inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Length1st_Dimension_feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Length1st_Dimension_feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Length1st_Dimension__yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Length1st_Dimension__yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_WidthDiameter2nd_Dimension_inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_WidthDiameter2nd_Dimension_inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_WidthDiameter2nd_Dimension_feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_WidthDiameter2nd_Dimension_feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_WidthDiameter2nd_Dimension_yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_WidthDiameter2nd_Dimension_yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_DepthThicknessHeight3rd_Dimension_inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_DepthThicknessHeight3rd_Dimension_inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_DepthThicknessHeight3rd_Dimension_feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_DepthThicknessHeight3rd_Dimension_feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_DepthThicknessHeight3rd_Dimension_yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_DepthThicknessHeight3rd_Dimension_yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Area__Square_Inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Area__Square_Inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Area__Square_Feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Area__Square_Feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Area__Square_Yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Area__Square_Yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Area__Square_Inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Area__Square_Inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Area__Square_Feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Area__Square_Feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Area__Square_Yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Area__Square_Yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Net_Weight__Troy_Ounces_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnNet_Weight__Troy_Ounces_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Net_WeightVolume__Ounces_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnNet_WeightVolume__Ounces_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Volume__Quarts_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Volume__Quarts_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Volume__Gallons_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Volume__Gallons_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Quarts_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Quarts_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__U_S__Gallons_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__U_S__Gallons_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Volume__Cubic_Inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Volume__Cubic_Inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Volume__Cubic_Feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Volume__Cubic_Feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Product_Volume__Cubic_Yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnProduct_Volume__Cubic_Yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Cubic_Inches_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Cubic_Inches_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Cubic_Feet_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Cubic_Feet_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Container_Gross_Volume__Cubic_Yards_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnContainer_Gross_Volume__Cubic_Yards_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Amount_payable__local_currency_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnAmount_payable__local_currency_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Amount_payable__with_ISO_currency_code_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnAmount_payable__with_ISO_currency_code_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Amount_payable_per_single_item__local_currency_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnAmount_payable_per_single_item__local_currency_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Amount_payable_per_single_item__with_ISO_currency_code_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnAmount_payable_per_single_item__with_ISO_currency_code_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Customer_Purchase_Order_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomer_Purchase_Order_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Consignment_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConsignment_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Bill_of_Lading_numberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBill_of_Lading_number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Routing_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRouting_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Ship_ToDeliver_To_Location_Code__Global_Location_Number_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnShip_ToDeliver_To_Location_Code__Global_Location_Number_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Bill_ToInvoice_Location_Code__Global_Location_Number_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnBill_ToInvoice_Location_Code__Global_Location_Number_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Purchase_From_Location_Code__Global_Location_Number_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnPurchase_From_Location_Code__Global_Location_Number_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Ship_for_Deliver_for_or_Forward_to_Location_Code__Global_Location_Number_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnShip_for_Deliver_for_or_Forward_to_Location_Code__Global_Location_Number_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Identification_of_a_physical_location__Global_Location_Number_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnIdentification_of_a_physical_location__Global_Location_Number_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Ship_ToDeliver_To_Postal_Code__Single_Postal_Authority_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnShip_ToDeliver_To_Postal_Code__Single_Postal_Authority_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Ship_ToDeliver_To_Postal_Code__with_ISO_country_code_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnShip_ToDeliver_To_Postal_Code__with_ISO_country_code_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Country_of_Origin__ISO_country_code_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnCountry_of_Origin__ISO_country_code_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Country_or_countries_of_initial_processingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_or_countries_of_initial_processing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Country_of_processingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_of_processing
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Country_of_disassemblyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_of_disassembly
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Country_of_full_process_chainColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountry_of_full_process_chain
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _NATO_Stock_Number__NSN_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnNATO_Stock_Number__NSN_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UNECE_Meat_Carcasses_and_cuts_classificationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUNECE_Meat_Carcasses_and_cuts_classification
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property expiration_date_and_timeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnexpiration_date_and_time
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Active_PotencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActive_Potency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Processor_approval_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessor_approval_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Roll_Products__WidthLengthCore_DiameterDirectionSplicesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnRoll_Products__WidthLengthCore_DiameterDirectionSplices
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Mobile_phone_identifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMobile_phone_identifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Global_Returnable_Asset_IdentifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGlobal_Returnable_Asset_Identifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Global_Individual_Asset_IdentifierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGlobal_Individual_Asset_Identifier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Price_per_Unit_of_MeasureColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrice_per_Unit_of_Measure
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property identification_of_the_components_of_an_itemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidentification_of_the_components_of_an_item
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property International_Bank_Account_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternational_Bank_Account_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Datetime_of_productionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatetime_of_production
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Global_Service_Relationship_NumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGlobal_Service_Relationship_Number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Payment_slip_reference_numberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPayment_slip_reference_number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Coupon_Extended_Code_Number_System_and_OfferColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoupon_Extended_Code_Number_System_and_Offer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Coupon_Extended_Code_Number_System_Offer_End_of_OfferColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoupon_Extended_Code_Number_System_Offer_End_of_Offer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Coupon_Extended_Code_Number_System_preceded_by_0Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoupon_Extended_Code_Number_System_preceded_by_0
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _Coupon_code_ID__North_America_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnCoupon_code_ID__North_America_
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Extended_Packaging_URLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExtended_Packaging_URL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Mutually_Agreed_Between_Trading_PartnersColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMutually_Agreed_Between_Trading_Partners
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Internal_Company_Codes9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInternal_Company_Codes9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property intColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnint
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As idataRow
+            Get
+                Return CType(Me.Rows(index),idataRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event idataRowChanging As idataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event idataRowChanged As idataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event idataRowDeleting As idataRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event idataRowDeleted As idataRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddidataRow(ByVal row As idataRow)
+            Me.Rows.Add(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

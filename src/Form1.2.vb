@@ -9,6 +9,11 @@ Partial Public Class Form1
     Private barcodelist As New List(Of String)()
     Private barcodedecode As New System.Text.StringBuilder()
     Private fkeypresss As Double = 0
+    ' M1.s appends the status texts here.
+    Public output As New System.Text.StringBuilder()
+    Public output2 As New System.Text.StringBuilder()
+    Public output3 As New System.Text.StringBuilder()
+    Public output4 As New System.Text.StringBuilder()
 
     Dim buffer As String = ""
     ''' <summary>

@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.IO.Ports
 Imports System.Text
 Imports System.Data.SqlServerCe
-Imports System.Drawing
 Imports System.Drawing.Printing
 
 Partial Public Class Form1

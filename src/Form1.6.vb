@@ -183,7 +183,7 @@ Partial Public Class Form1
 
         End Try
     End Sub
-    Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         timestop = Environment.TickCount
         timestart = Environment.TickCount
         ' Each new keystroke stops Timer5, so it only fires once the input has gone quiet and the
@@ -191,7 +191,7 @@ Partial Public Class Form1
         Timer5.Stop()
     End Sub
 
-    Private Sub TextBox1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
         ' KeyPress reset timestart, so this measures how long the key took to come up. Only fast
         ' scanner keystrokes, under 100 ms, start Timer5. Slower keys, such as typing by hand,
         ' drop their character again.
@@ -225,7 +225,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         M1.dg4gs1filterexecute()
     End Sub
 
@@ -234,6 +234,75 @@ Partial Public Class Form1
         If MessageBox.Show("Are you sure?", "Deleting", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then
             e.Cancel = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Hands the collected barcodedecode to f() on the UI thread. Invoke waits until f() has run,
+    ''' so the callers may clear barcodedecode as soon as this returns.
+    ''' </summary>
+    Public Sub delegateaddrow()
+        Me.Invoke(New Delega(AddressOf f))
+    End Sub
+
+    Private Sub data1addsscc()
+        DataGridView1.Rows.Add("00", array(0, 0), Trim(barcodedecode.ToString).Substring(2))
+    End Sub
+
+    Private Sub data1addcodes()
+        DataGridView1.Rows.Add(codebg, array(codebg, 0), restcodebg)
+    End Sub
+
+    Private Sub krajinacb2()
+        krajina = ComboBox2.SelectedValue
+    End Sub
+
+    ''' <summary>
+    ''' The first character is the number of decimals in the rest (GS1 310n-393n): "3000500" gives
+    ''' "0.500", "2123456" gives "1234.56".
+    ''' </summary>
+    Function convertdecimalplace(ByVal s As String) As String
+        Dim decimals As Integer = CInt(s.Substring(0, 1))
+        Dim digits As String = s.Substring(1).TrimStart("0"c).PadLeft(decimals + 1, "0"c)
+        If decimals = 0 Then Return digits
+        Return digits.Insert(digits.Length - decimals, ".")
+    End Function
+
+    ''' <summary>
+    ''' YYMMDD becomes DDMMYY by reversing the order of the two-character groups.
+    ''' </summary>
+    Function datumreverrs(ByVal s As String) As String
+        Dim reversed As String = String.Empty
+        For i As Integer = 0 To s.Length - 2 Step 2
+            reversed = s.Substring(i, 2) & reversed
+        Next
+        Return reversed
+    End Function
+
+    ''' <summary>
+    ''' Direct scanner: polls the numpad keys in cisla, collects code(key) in buffer and, after time3
+    ''' ms without a key, hands buffer on as Timer5_Tick does.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+        Try
+            For Each key As Integer In cisla
+                If (GetAsyncKeyState(key) And &H8000) <> 0 Then
+                    buffer &= code(key)
+                    fkeypresss = Environment.TickCount
+                End If
+            Next
+            If buffer <> String.Empty AndAlso Environment.TickCount - fkeypresss > time3 Then
+                barcodedecode.Clear()
+                barcodedecode.Append(Trim(buffer))
+                buffer = String.Empty
+                delegateaddrow()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
+        M1.Timer2()
     End Sub
 
     Public Delegate Sub Delega()

@@ -311,6 +311,8 @@ Module M1
         Dim serial As String = String.Empty
 
         Dim strDriveName As String = System.IO.Path.GetPathRoot(drive)
+        ' Mono gives no root for a drive letter; the drive name itself is what the query needs.
+        If String.IsNullOrEmpty(strDriveName) Then strDriveName = drive
         strDriveName = Replace(strDriveName, "\", String.Empty)
         Using searcher As New ManagementObjectSearcher("SELECT VolumeSerialNumber FROM Win32_LogicalDisk Where Name = '" + strDriveName.Replace("'", "\'") + "'")
 
@@ -497,7 +499,7 @@ EndIfNoKey:
 
                 xmlWriterSettings.Indent = True
 
-                Dim xmlWriter = XmlWriter.Create(Application.StartupPath + "/MyXML.xml", xmlWriterSettings)
+                Dim xmlWriter = System.Xml.XmlWriter.Create(Application.StartupPath + "/MyXML.xml", xmlWriterSettings)
 
                 With xmlWriter
 

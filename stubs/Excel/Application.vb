@@ -1,0 +1,53 @@
+' A stand-in for Excel's automation object (ProgId Excel.Application) that writes .xlsx files
+' through ClosedXML, for running the program under Mono, where there is no COM. Visual Basic's
+' CreateObject on Mono makes the class whose ProgId attribute (or full name) matches, looking
+' through the assemblies beside the program, so this assembly only has to sit there.
+Imports System.Runtime.InteropServices
+
+''' <summary>The application object that CreateObject("Excel.Application") returns.</summary>
+<ComVisible(True)>
+<ProgId("Excel.Application")>
+Public Class Application
+
+    Private ReadOnly _workbooks As Workbooks
+
+    Public Sub New()
+        _workbooks = New Workbooks(Me)
+    End Sub
+
+    ''' <summary>The open workbooks.</summary>
+    Public ReadOnly Property Workbooks As Workbooks
+        Get
+            Return _workbooks
+        End Get
+    End Property
+
+    ''' <summary>The workbook most recently added that is still open, or Nothing.</summary>
+    Public ReadOnly Property ActiveWorkbook As Workbook
+        Get
+            Return _workbooks.Last()
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The version as a string with no decimal point, so that it reads as 16 whatever the
+    ''' culture, even after its points are replaced with commas.
+    ''' </summary>
+    Public ReadOnly Property Version As String
+        Get
+            Return "16"
+        End Get
+    End Property
+
+    ''' <summary>Kept only to be read back: this stand-in never prompts.</summary>
+    Public Property DisplayAlerts As Boolean = True
+
+    ''' <summary>Kept only to be read back: this stand-in has no window.</summary>
+    Public Property Visible As Boolean
+
+    ''' <summary>Closes every workbook that is still open, without saving it.</summary>
+    Public Sub Quit()
+        _workbooks.CloseAll()
+    End Sub
+
+End Class
