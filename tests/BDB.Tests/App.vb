@@ -1,0 +1,108 @@
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts BDB.exe under Mono on the test's X display (xvfb-run), as the README does, on a fresh
+''' DB2.sdf made from src/DB2.sql, drives it with xdotool and reads what it stores.
+''' </summary>
+Public Class App
+    Implements IDisposable
+
+    Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    Public ReadOnly Database As String = IO.Path.Combine(Folder, "DB2.sdf")
+    Private ReadOnly process As Process
+    Public ReadOnly Window As String
+
+    Public Sub New(Optional ByVal lang As String = "C", Optional ByVal prepare As Action(Of App) = Nothing)
+        IO.File.Delete(Database)
+        IO.File.Delete(IO.Path.Combine(Folder, "MyXML.xml"))
+        Sql(IO.File.ReadAllText(IO.Path.Combine(Folder, "DB2.sql")))
+        If prepare IsNot Nothing Then prepare(Me)
+        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "bdbhome" & Guid.NewGuid.ToString("N"))
+        Dim info As New ProcessStartInfo("mono", "BDB.exe") With {.WorkingDirectory = Folder, .UseShellExecute = False}
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        info.EnvironmentVariables("LANG") = lang
+        info.EnvironmentVariables("HOME") = home
+        info.EnvironmentVariables("XDG_CONFIG_HOME") = IO.Path.Combine(home, ".config")
+        info.EnvironmentVariables("XDG_DATA_HOME") = IO.Path.Combine(home, ".local/share")
+        process = Process.Start(info)
+        Dim sw = Stopwatch.StartNew()
+        Do While sw.ElapsedMilliseconds < 60000
+            Window = Shell("search --name ^BDB$").Trim().Split(CChar(vbLf)).Last()
+            If Window <> "" AndAlso Scalar("SELECT COUNT(*) FROM pocetspusteni") = "1" Then Exit Do
+            Thread.Sleep(500)
+        Loop
+        Thread.Sleep(3000)
+    End Sub
+
+    ''' <summary>Runs xdotool with these arguments and returns what it printed.</summary>
+    Public Shared Function Shell(ByVal args As String, Optional ByVal tool As String = "xdotool") As String
+        Dim p = Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return output
+    End Function
+
+    ''' <summary>Types as a keyboard-wedge scanner does: fast keys, then a pause.</summary>
+    Public Sub Scan(ByVal code As String)
+        Shell("type --delay 8 " & code)
+        Thread.Sleep(1500)
+    End Sub
+
+    Public Sub Key(ByVal keys As String, Optional ByVal pause As Integer = 1000)
+        Shell("key " & keys)
+        Thread.Sleep(pause)
+    End Sub
+
+    Public Sub Type(ByVal text As String)
+        Shell("type --delay 20 """ & text & """")
+        Thread.Sleep(500)
+    End Sub
+
+    ''' <summary>Clicks at x, y in the main window.</summary>
+    Public Sub Click(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As Integer = 1)
+        Shell("mousemove --window " & Window & " " & x & " " & y & " click " & button)
+        Thread.Sleep(1500)
+    End Sub
+
+    ''' <summary>The shown grid, as the Copy button puts it on the clipboard.</summary>
+    Public Function CopyGrid() As String
+        Click(232, 12)
+        Return Shell("-o -selection clipboard", "xclip")
+    End Function
+
+    Public Function HasWindow(ByVal name As String) As Boolean
+        Return Shell("search --onlyvisible --name ^" & name & "$").Trim() <> ""
+    End Function
+
+    Public Sub Sql(ByVal text As String, ParamArray values() As Object)
+        Using con As New SqliteConnection("Data Source=" & Database)
+            con.Open()
+            Using cmd As New SqliteCommand(text, con)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & (i + 1), values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Function Scalar(ByVal text As String) As String
+        Using con As New SqliteConnection("Data Source=" & Database)
+            con.Open()
+            Using cmd As New SqliteCommand(text, con)
+                Return Convert.ToString(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not process.HasExited Then process.Kill()
+        process.WaitForExit()
+    End Sub
+
+    ' Places in the main window (x, y from its top-left corner).
+    Public Const DatabaseTabX As Integer = 78, TabY As Integer = 74, SsccTabX As Integer = 134
+End Class
