@@ -433,7 +433,8 @@ Module M1
                 Next
 
 
-                If (bok2.EncryptData(DecryptCryptoJSAESString(Alphabetic_key, driveSerial + Transactionid).ToLower) = output3) Then
+                ' LCase gives an empty text where the key does not decrypt (Nothing), so such a key is refused below.
+                If (bok2.EncryptData(LCase(DecryptCryptoJSAESString(Alphabetic_key, driveSerial + Transactionid))) = output3) Then
                     My.Settings.heslonumber = output4.ToString
 
                     Dim bok3 = New Simple3Des(driveSerial + output4.ToString)

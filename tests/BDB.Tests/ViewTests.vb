@@ -1,0 +1,39 @@
+Public Class ViewTests
+
+    Private Shared Sub OneAliasedPallet(ByVal app As App)
+        app.Sql("INSERT INTO GTINALIAS (GTIN, Alias, Color) VALUES (@p1, @p2, @p3)", "09501101020917", "Milk", "Red")
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseTabShowsTheStoredRowWithItsAlias()
+        Using app As New App(prepare:=AddressOf OneAliasedPallet)
+            app.Scan("00123456789012345675")
+            app.Scan("02095011010209171725013110ABC")
+            app.Click(App.DatabaseTabX, App.TabY)
+            Dim grid = app.CopyGrid()
+            Assert.Contains("GS1" & vbTab & "Date" & vbTab & "alias" & vbTab & vbCrLf, grid)
+            Assert.Contains("123456789012345675" & vbTab & "09501101020917" & vbTab, grid)
+            Assert.Contains(vbTab & "Milk" & vbTab, grid)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SsccTabListsThePalletChosenByItsSscc()
+        Using app As New App(prepare:=AddressOf OneAliasedPallet)
+            app.Scan("00123456789012345675")
+            app.Scan("02095011010209171725013110ABC")
+            app.Scan("00123456789012345682")
+            app.Scan("02040063813339311725020110DEF")
+            app.Click(App.SsccTabX, App.TabY)
+            app.Click(150, 96)
+            app.Key("ctrl+a")
+            app.Type("123456789012345675")
+            app.Key("Escape")
+            Dim grid = app.CopyGrid()
+            Assert.Contains("123456789012345675" & vbTab & "09501101020917" & vbTab, grid)
+            Assert.DoesNotContain("123456789012345682", grid)
+            Assert.Contains("Milk", grid)
+        End Using
+    End Sub
+
+End Class
