@@ -4,6 +4,8 @@ Public Class Form10
 
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Je()
+        ' M1.s writes the trial text here only when it locks; otherwise it stands on Form1's toolbar.
+        If Label10.Text = String.Empty Then Label10.Text = Form1.ToolStripLabel1.Text
     End Sub
 
     Private Sub Form10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
