@@ -14,13 +14,20 @@ Public Class App
     Public ReadOnly Database As String = IO.Path.Combine(Folder, "DB2.sdf")
     Private ReadOnly process As Process
     Public ReadOnly Window As String
+    ''' <summary>The user's home: the settings, and the folder the file dialogs open in.</summary>
+    Public ReadOnly Home As String
 
-    Public Sub New(Optional ByVal lang As String = "C", Optional ByVal prepare As Action(Of App) = Nothing)
-        IO.File.Delete(Database)
-        IO.File.Delete(IO.Path.Combine(Folder, "MyXML.xml"))
-        Sql(IO.File.ReadAllText(IO.Path.Combine(Folder, "DB2.sql")))
-        If prepare IsNot Nothing Then prepare(Me)
-        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "bdbhome" & Guid.NewGuid.ToString("N"))
+    ''' <summary>Without a home, starts on a fresh database and a new home; with one, starts again on both.</summary>
+    Public Sub New(Optional ByVal lang As String = "C", Optional ByVal prepare As Action(Of App) = Nothing, Optional ByVal home As String = Nothing)
+        If home Is Nothing Then
+            IO.File.Delete(Database)
+            IO.File.Delete(IO.Path.Combine(Folder, "MyXML.xml"))
+            Sql(IO.File.ReadAllText(IO.Path.Combine(Folder, "DB2.sql")))
+            If prepare IsNot Nothing Then prepare(Me)
+            home = IO.Path.Combine(IO.Path.GetTempPath(), "bdbhome" & Guid.NewGuid.ToString("N"))
+            IO.Directory.CreateDirectory(home)
+        End If
+        Me.Home = home
         Dim info As New ProcessStartInfo("mono", "BDB.exe") With {.WorkingDirectory = Folder, .UseShellExecute = False}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         info.EnvironmentVariables("LANG") = lang
@@ -30,7 +37,7 @@ Public Class App
         process = Process.Start(info)
         Dim sw = Stopwatch.StartNew()
         Do While sw.ElapsedMilliseconds < 60000
-            Window = Shell("search --name ^BDB$").Trim().Split(CChar(vbLf)).Last()
+            Window = Shell("search --onlyvisible --name ^BDB$").Trim().Split(CChar(vbLf)).Last()
             If Window <> "" AndAlso Scalar("SELECT COUNT(*) FROM pocetspusteni") = "1" Then Exit Do
             Thread.Sleep(500)
         Loop
@@ -62,9 +69,9 @@ Public Class App
     End Sub
 
     ''' <summary>Clicks at x, y in the main window.</summary>
-    Public Sub Click(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As Integer = 1)
-        Shell("mousemove --window " & Window & " " & x & " " & y & " click " & button)
-        Thread.Sleep(1500)
+    Public Sub Click(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As Integer = 1, Optional ByVal pause As Integer = 1500, Optional ByVal inWindow As String = Nothing)
+        Shell("mousemove --window " & If(inWindow, Window) & " " & x & " " & y & " click " & button)
+        Thread.Sleep(pause)
     End Sub
 
     ''' <summary>The shown grid, as the Copy button puts it on the clipboard.</summary>
@@ -74,7 +81,7 @@ Public Class App
     End Function
 
     Public Function HasWindow(ByVal name As String) As Boolean
-        Return Shell("search --onlyvisible --name ^" & name & "$").Trim() <> ""
+        Return Shell("search --onlyvisible --name ""^" & name & "$""").Trim() <> ""
     End Function
 
     Public Sub Sql(ByVal text As String, ParamArray values() As Object)
@@ -98,11 +105,36 @@ Public Class App
         End Using
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11.so.6" (ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As Long
+    Private Declare Function XSendEvent Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As Long, ByVal propagate As Boolean, ByVal mask As Long, ByVal ev As Long()) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+
+    ''' <summary>Closes the main window as a window manager's close button does; true once the program has ended.</summary>
+    Public Function Close() As Boolean
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        ' An XClientMessageEvent: ClientMessage (33), sent, display, window, WM_PROTOCOLS, format 32, WM_DELETE_WINDOW.
+        Dim ev(23) As Long
+        ev(0) = 33 : ev(2) = 1 : ev(3) = display.ToInt64() : ev(4) = CLng(Window) : ev(6) = 32
+        ev(5) = XInternAtom(display, "WM_PROTOCOLS", False)
+        ev(7) = XInternAtom(display, "WM_DELETE_WINDOW", False)
+        XSendEvent(display, ev(4), False, 0, ev)
+        XCloseDisplay(display)
+        Return process.WaitForExit(20000)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not process.HasExited Then process.Kill()
         process.WaitForExit()
     End Sub
 
+    ''' <summary>An x near the window's right edge: the country list, and on the SSCC tab the GTIN filter below it.</summary>
+    Public Function RightX() As Integer
+        Return CInt(Shell("getwindowgeometry --shell " & Window).Split(CChar(vbLf)).First(Function(l) l.StartsWith("WIDTH=")).Substring(6)) - 200
+    End Function
+
     ' Places in the main window (x, y from its top-left corner).
     Public Const DatabaseTabX As Integer = 78, TabY As Integer = 74, SsccTabX As Integer = 134
+    Public Const ToolY As Integer = 12, NewX As Integer = 26, OpenX As Integer = 73, SaveX As Integer = 129, PrintX As Integer = 177
+    Public Const ExcelX As Integer = 399, SettingsX As Integer = 460, AboutX As Integer = 525
 End Class

@@ -25,4 +25,14 @@ Public Class ScanTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NewClearsTheScanGrid()
+        Using app As New App()
+            app.Scan("00123456789012345675")
+            Assert.Contains("123456789012345675", app.CopyGrid())
+            app.Click(App.NewX, App.ToolY)
+            Assert.DoesNotContain("123456789012345675", app.CopyGrid())
+        End Using
+    End Sub
+
 End Class

@@ -36,4 +36,26 @@ Public Class ViewTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub GtinFilterKeepsTheRowsOfTheChosenGtin()
+        Using app As New App()
+            app.Scan("00123456789012345675")
+            app.Scan("02095011010209171725013110ABC")
+            app.Scan("00123456789012345675")
+            app.Scan("02040063813339311725020110DEF")
+            app.Click(App.SsccTabX, App.TabY)
+            app.Click(150, 96)
+            app.Key("ctrl+a")
+            app.Type("123456789012345675")
+            app.Key("Escape")
+            Assert.Contains(vbTab & "04006381333931" & vbTab, app.CopyGrid())
+            app.Click(app.RightX, 96)
+            app.Key("Down", 500)
+            app.Key("Return")
+            Dim grid = app.CopyGrid()
+            Assert.Contains(vbTab & "09501101020917" & vbTab, grid)
+            Assert.DoesNotContain("04006381333931", grid)
+        End Using
+    End Sub
+
 End Class

@@ -1,0 +1,27 @@
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub SettingsAddsAColumnToIdata()
+        Using app As New App()
+            app.Click(App.SettingsX, App.ToolY, pause:=2500)
+            Dim dialog = App.Shell("search --onlyvisible --name ^Settings$").Split(CChar(vbLf)).First()
+            app.Click(172, 23, inWindow:=dialog)
+            app.Click(172, 365, inWindow:=dialog)
+            app.Type("Pallet No")
+            app.Click(380, 365, pause:=2500, inWindow:=dialog)
+            Assert.Equal("1", app.Scalar("SELECT COUNT(*) FROM pragma_table_info('idata') WHERE name = 'Pallet No'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensAndCloses()
+        Using app As New App()
+            app.Click(App.AboutX, App.ToolY, pause:=2500)
+            
+            Assert.True(app.HasWindow("About BDB"))
+            app.Key("Return", 1500)
+            Assert.False(app.HasWindow("About BDB"))
+        End Using
+    End Sub
+
+End Class
