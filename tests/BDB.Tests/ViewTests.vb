@@ -4,6 +4,19 @@ Public Class ViewTests
         app.Sql("INSERT INTO GTINALIAS (GTIN, Alias, Color) VALUES (@p1, @p2, @p3)", "09501101020917", "Milk", "Red")
     End Sub
 
+    ''' <summary>Scans two pallet codes (GTIN 09501101020917, then 04006381333931 on the second SSCC), then picks SSCC 123456789012345675 on the SSCC tab.</summary>
+    Private Shared Sub ScanTwoAndChooseTheFirstSscc(ByVal app As App, ByVal secondSscc As String)
+        app.Scan("00123456789012345675")
+        app.Scan("02095011010209171725013110ABC")
+        app.Scan("00" & secondSscc)
+        app.Scan("02040063813339311725020110DEF")
+        app.Click(App.SsccTabX, App.TabY)
+        app.Click(150, 96)
+        app.Key("ctrl+a")
+        app.Type("123456789012345675")
+        app.Key("Escape")
+    End Sub
+
     <Fact>
     Public Sub DatabaseTabShowsTheStoredRowWithItsAlias()
         Using app As New App(prepare:=AddressOf OneAliasedPallet)
@@ -20,15 +33,7 @@ Public Class ViewTests
     <Fact>
     Public Sub SsccTabListsThePalletChosenByItsSscc()
         Using app As New App(prepare:=AddressOf OneAliasedPallet)
-            app.Scan("00123456789012345675")
-            app.Scan("02095011010209171725013110ABC")
-            app.Scan("00123456789012345682")
-            app.Scan("02040063813339311725020110DEF")
-            app.Click(App.SsccTabX, App.TabY)
-            app.Click(150, 96)
-            app.Key("ctrl+a")
-            app.Type("123456789012345675")
-            app.Key("Escape")
+            ScanTwoAndChooseTheFirstSscc(app, "123456789012345682")
             Dim grid = app.CopyGrid()
             Assert.Contains("123456789012345675" & vbTab & "09501101020917" & vbTab, grid)
             Assert.DoesNotContain("123456789012345682", grid)
@@ -39,15 +44,7 @@ Public Class ViewTests
     <Fact>
     Public Sub GtinFilterKeepsTheRowsOfTheChosenGtin()
         Using app As New App()
-            app.Scan("00123456789012345675")
-            app.Scan("02095011010209171725013110ABC")
-            app.Scan("00123456789012345675")
-            app.Scan("02040063813339311725020110DEF")
-            app.Click(App.SsccTabX, App.TabY)
-            app.Click(150, 96)
-            app.Key("ctrl+a")
-            app.Type("123456789012345675")
-            app.Key("Escape")
+            ScanTwoAndChooseTheFirstSscc(app, "123456789012345675")
             Assert.Contains(vbTab & "04006381333931" & vbTab, app.CopyGrid())
             app.Click(app.RightX, 96)
             app.Key("Down", 500)
