@@ -9,11 +9,7 @@ Imports System.Runtime.InteropServices
 <ProgId("Excel.Application")>
 Public Class Application
 
-    Private ReadOnly _workbooks As Workbooks
-
-    Public Sub New()
-        _workbooks = New Workbooks(Me)
-    End Sub
+    Private ReadOnly _workbooks As New Workbooks()
 
     ''' <summary>The open workbooks.</summary>
     Public ReadOnly Property Workbooks As Workbooks
@@ -41,9 +37,6 @@ Public Class Application
 
     ''' <summary>Kept only to be read back: this stand-in never prompts.</summary>
     Public Property DisplayAlerts As Boolean = True
-
-    ''' <summary>Kept only to be read back: this stand-in has no window.</summary>
-    Public Property Visible As Boolean
 
     ''' <summary>Closes every workbook that is still open, without saving it.</summary>
     Public Sub Quit()

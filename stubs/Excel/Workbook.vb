@@ -7,32 +7,14 @@ Imports ClosedXML.Excel
 ''' <summary>The application's open workbooks.</summary>
 Public Class Workbooks
 
-    Private ReadOnly _application As Application
     Private ReadOnly _open As New List(Of Workbook)
 
-    Friend Sub New(application As Application)
-        _application = application
-    End Sub
-
     ''' <summary>Adds a new workbook with one empty sheet named Sheet1 and returns it.</summary>
-    Public Function Add(Optional Template As Object = Nothing) As Workbook
+    Public Function Add() As Workbook
         Dim book As New Workbook(Me)
         _open.Add(book)
         Return book
     End Function
-
-    Public ReadOnly Property Count As Integer
-        Get
-            Return _open.Count
-        End Get
-    End Property
-
-    ''' <summary>The workbook at a 1-based position.</summary>
-    Default Public ReadOnly Property Item(Index As Object) As Workbook
-        Get
-            Return _open(Convert.ToInt32(Index) - 1)
-        End Get
-    End Property
 
     Friend Function Last() As Workbook
         If _open.Count = 0 Then Return Nothing
@@ -78,12 +60,6 @@ Public Class Workbook
         End Get
     End Property
 
-    Public ReadOnly Property Worksheets As Sheets
-        Get
-            Return _sheets
-        End Get
-    End Property
-
     ''' <summary>
     ''' Writes the workbook as an .xlsx file at Filename, replacing any file there. The file is
     ''' written whatever its extension says.
@@ -117,17 +93,9 @@ Public Class Sheets
         _workbook = workbook
     End Sub
 
-    Public ReadOnly Property Count As Integer
-        Get
-            Return _workbook.Book.Worksheets.Count
-        End Get
-    End Property
-
-    ''' <summary>The sheet at a 1-based position, or the sheet of that name.</summary>
+    ''' <summary>The sheet at a 1-based position.</summary>
     Default Public ReadOnly Property Item(Index As Object) As Worksheet
         Get
-            Dim name = TryCast(Index, String)
-            If name IsNot Nothing Then Return New Worksheet(_workbook.Book.Worksheet(name))
             Return New Worksheet(_workbook.Book.Worksheet(Convert.ToInt32(Index)))
         End Get
     End Property

@@ -11,23 +11,10 @@ Public Class Worksheet
         _sheet = sheet
     End Sub
 
-    Public Property Name As String
+    ''' <summary>The cell at a 1-based row and column.</summary>
+    Public ReadOnly Property Cells(RowIndex As Object, ColumnIndex As Object) As Range
         Get
-            Return _sheet.Name
-        End Get
-        Set(value As String)
-            _sheet.Name = value
-        End Set
-    End Property
-
-    ''' <summary>The cell at a 1-based row and column, or every cell when none is given.</summary>
-    Public ReadOnly Property Cells(Optional RowIndex As Object = Nothing, Optional ColumnIndex As Object = Nothing) As Range
-        Get
-            If RowIndex Is Nothing AndAlso ColumnIndex Is Nothing Then
-                Return New Range(_sheet, _sheet.Range(1, 1, XLHelper.MaxRowNumber, XLHelper.MaxColumnNumber))
-            End If
-            Dim row = Convert.ToInt32(RowIndex)
-            Dim column = If(ColumnIndex Is Nothing, 1, ColumnNumber(ColumnIndex))
+            Dim row = Convert.ToInt32(RowIndex), column = Convert.ToInt32(ColumnIndex)
             Return New Range(_sheet, _sheet.Range(row, column, row, column))
         End Get
     End Property
@@ -44,32 +31,14 @@ Public Class Worksheet
         End Get
     End Property
 
-    ''' <summary>
-    ''' Whole columns: a letter span such as "A:Q", one letter such as "C", or a 1-based number;
-    ''' every column when none is given.
-    ''' </summary>
-    Public ReadOnly Property Columns(Optional Index As Object = Nothing) As Range
+    ''' <summary>Whole columns, from a letter span such as "A:Q".</summary>
+    Public ReadOnly Property Columns(Index As String) As Range
         Get
-            Dim first = 1, last = XLHelper.MaxColumnNumber
-            If Index IsNot Nothing Then
-                Dim spec = TryCast(Index, String)
-                If spec Is Nothing Then
-                    first = Convert.ToInt32(Index)
-                    last = first
-                Else
-                    Dim parts = spec.Split(":"c)
-                    first = ColumnNumber(parts(0).Trim())
-                    last = If(parts.Length > 1, ColumnNumber(parts(1).Trim()), first)
-                End If
-            End If
+            Dim letters = Index.Split(":"c)
+            Dim first = XLHelper.GetColumnNumberFromLetter(letters(0).Trim())
+            Dim last = XLHelper.GetColumnNumberFromLetter(letters(letters.Length - 1).Trim())
             Return New Range(_sheet, _sheet.Range(1, first, XLHelper.MaxRowNumber, last))
         End Get
     End Property
-
-    Private Shared Function ColumnNumber(column As Object) As Integer
-        Dim letters = TryCast(column, String)
-        If letters Is Nothing Then Return Convert.ToInt32(column)
-        Return XLHelper.GetColumnNumberFromLetter(letters)
-    End Function
 
 End Class
