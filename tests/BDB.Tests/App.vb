@@ -16,6 +16,8 @@ Public Class App
     Public ReadOnly Window As String
     ''' <summary>The user's home: the settings, and the folder the file dialogs open in.</summary>
     Public ReadOnly Home As String
+    ''' <summary>The test run's own X connection, kept open so that Xvfb never resets between two starts.</summary>
+    Private Shared display As IntPtr
 
     ''' <summary>Without a home, starts on a fresh database and a new home; with one, starts again on both.</summary>
     Public Sub New(Optional ByVal lang As String = "C", Optional ByVal prepare As Action(Of App) = Nothing, Optional ByVal home As String = Nothing)
@@ -28,6 +30,7 @@ Public Class App
             IO.Directory.CreateDirectory(home)
         End If
         Me.Home = home
+        If display = IntPtr.Zero Then display = XOpenDisplay(IntPtr.Zero)
         Dim info As New ProcessStartInfo("mono", "BDB.exe") With {.WorkingDirectory = Folder, .UseShellExecute = False}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         info.EnvironmentVariables("LANG") = lang
@@ -36,11 +39,12 @@ Public Class App
         info.EnvironmentVariables("XDG_DATA_HOME") = IO.Path.Combine(home, ".local/share")
         process = Process.Start(info)
         Dim sw = Stopwatch.StartNew()
-        Do While sw.ElapsedMilliseconds < 60000
+        Do While sw.ElapsedMilliseconds < 60000 AndAlso Not process.HasExited
             Window = Shell("search --onlyvisible --name ^BDB$").Trim().Split(CChar(vbLf)).Last()
             If Window <> "" AndAlso Scalar("SELECT COUNT(*) FROM pocetspusteni") = "1" Then Exit Do
             Thread.Sleep(500)
         Loop
+        If Window = "" Then Throw New Exception(If(process.HasExited, "BDB.exe exited with code " & process.ExitCode & " before its window showed", "BDB.exe showed no window within 60 s"))
         Thread.Sleep(3000)
     End Sub
 
@@ -108,18 +112,17 @@ Public Class App
     Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
     Private Declare Function XInternAtom Lib "libX11.so.6" (ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As Long
     Private Declare Function XSendEvent Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As Long, ByVal propagate As Boolean, ByVal mask As Long, ByVal ev As Long()) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
 
     ''' <summary>Closes the main window as a window manager's close button does; true once the program has ended.</summary>
     Public Function Close() As Boolean
-        Dim display = XOpenDisplay(IntPtr.Zero)
         ' An XClientMessageEvent: ClientMessage (33), sent, display, window, WM_PROTOCOLS, format 32, WM_DELETE_WINDOW.
         Dim ev(23) As Long
         ev(0) = 33 : ev(2) = 1 : ev(3) = display.ToInt64() : ev(4) = CLng(Window) : ev(6) = 32
         ev(5) = XInternAtom(display, "WM_PROTOCOLS", False)
         ev(7) = XInternAtom(display, "WM_DELETE_WINDOW", False)
         XSendEvent(display, ev(4), False, 0, ev)
-        XCloseDisplay(display)
+        XFlush(display)
         Return process.WaitForExit(20000)
     End Function
 
