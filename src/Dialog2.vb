@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Public Class Dialog2
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
@@ -82,7 +80,6 @@ Public Class Dialog2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Trim(TextBox1.Text) = String.Empty Then Return
         Form1.addcolumn(TextBox1.Text)
         Form1.IdataTableAdapter1.Fill(Form1.DBBarDataSet.idata)
         listcolumns()
@@ -90,7 +87,6 @@ Public Class Dialog2
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim name As String = Trim(TextBox1.Text).Trim("["c, "]"c)
-        If name = String.Empty Then Return
         Form1.delcolumn(name)
         ' The dropped column leaves the table too, or the next save would still name it.
         If Form1.DBBarDataSet.idata.Columns.Contains(name) Then

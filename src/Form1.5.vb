@@ -151,7 +151,6 @@ Partial Public Class Form1
                 b = b + 1
                 For i As Integer = 0 To r.Cells.Count - 1
 
-                    ' Convert.ToString gives an empty text for an empty (DBNull) cell, where CStr would throw.
                     ts.Append(Convert.ToString(r.Cells(i).Value) & vbTab)
 
                 Next

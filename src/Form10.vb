@@ -1,5 +1,3 @@
-Imports System.Xml
-
 Public Class Form10
 
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

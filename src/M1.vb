@@ -433,7 +433,6 @@ Module M1
                 Next
 
 
-                ' LCase gives an empty text where the key does not decrypt (Nothing), so such a key is refused below.
                 If (bok2.EncryptData(LCase(DecryptCryptoJSAESString(Alphabetic_key, driveSerial + Transactionid))) = output3) Then
                     My.Settings.heslonumber = output4.ToString
 

@@ -66,13 +66,6 @@ Namespace DBBarDataSetTableAdapters
             Return Me.Adapter.Fill(dataTable)
         End Function
         
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As DBBarDataSet.idataDataTable
-            Dim dataTable As DBBarDataSet.idataDataTable = New DBBarDataSet.idataDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
-        
         Public Overloads Overridable Function Update(ByVal dataTable As DBBarDataSet.idataDataTable) As Integer
             Me.InitCommands(dataTable)
             Return Me.Adapter.Update(dataTable)
@@ -80,17 +73,6 @@ Namespace DBBarDataSetTableAdapters
         
         Public Overloads Overridable Function Update(ByVal dataSet As DBBarDataSet) As Integer
             Return Me.Update(dataSet.idata)
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
-            Return Me.Update(New Global.System.Data.DataRow() {dataRow})
-        End Function
-        
-        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
-            If (dataRows.Length > 0) Then
-                Me.InitCommands(dataRows(0).Table)
-            End If
-            Return Me.Adapter.Update(dataRows)
         End Function
         
         '''<summary>

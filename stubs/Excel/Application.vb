@@ -18,10 +18,10 @@ Public Class Application
         End Get
     End Property
 
-    ''' <summary>The workbook most recently added that is still open, or Nothing.</summary>
+    ''' <summary>The workbook most recently added.</summary>
     Public ReadOnly Property ActiveWorkbook As Workbook
         Get
-            Return _workbooks.Last()
+            Return _workbooks.Open.Last()
         End Get
     End Property
 
@@ -35,12 +35,14 @@ Public Class Application
         End Get
     End Property
 
-    ''' <summary>Kept only to be read back: this stand-in never prompts.</summary>
+    ''' <summary>Set by the program; this stand-in never prompts.</summary>
     Public Property DisplayAlerts As Boolean = True
 
-    ''' <summary>Closes every workbook that is still open, without saving it.</summary>
+    ''' <summary>Closes every workbook, without saving it.</summary>
     Public Sub Quit()
-        _workbooks.CloseAll()
+        For Each book In _workbooks.Open
+            book.Close()
+        Next
     End Sub
 
 End Class

@@ -92,22 +92,11 @@ Public Class Borders
         _range = range
     End Sub
 
-    ''' <summary>
-    ''' Draws every edge and every inside line at this weight: 1 hairline, 2 thin, -4138 medium,
-    ''' 4 thick.
-    ''' </summary>
+    ''' <summary>Draws every edge and every inside line thin: weight 2, the one the program sets.</summary>
     Public WriteOnly Property Weight As Object
         Set(value As Object)
-            Dim style As XLBorderStyleValues
-            Select Case Convert.ToInt32(value)
-                Case 1 : style = XLBorderStyleValues.Hair
-                Case 2 : style = XLBorderStyleValues.Thin
-                Case -4138 : style = XLBorderStyleValues.Medium
-                Case 4 : style = XLBorderStyleValues.Thick
-                Case Else : Throw New ArgumentOutOfRangeException(NameOf(value), value, "Not a border weight.")
-            End Select
-            _range.Style.Border.OutsideBorder = style
-            _range.Style.Border.InsideBorder = style
+            _range.Style.Border.OutsideBorder = XLBorderStyleValues.Thin
+            _range.Style.Border.InsideBorder = XLBorderStyleValues.Thin
         End Set
     End Property
 

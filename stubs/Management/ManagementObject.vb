@@ -1,7 +1,4 @@
 ' Stand-in for WMI's System.Management (Win32_LogicalDisk VolumeSerialNumber only) for running under Mono.
-Option Strict On
-Option Explicit On
-
 Imports System.Collections.Generic
 
 Namespace System.Management
@@ -12,18 +9,13 @@ Namespace System.Management
         Private ReadOnly _properties As Dictionary(Of String, Object)
 
         Friend Sub New(properties As Dictionary(Of String, Object))
-            _properties = New Dictionary(Of String, Object)(properties, StringComparer.OrdinalIgnoreCase)
+            _properties = properties
         End Sub
 
-        ''' <summary>The value of a selected property, by name (case-insensitive, as in WMI).</summary>
+        ''' <summary>The value of a selected property, by name.</summary>
         Default Public ReadOnly Property Item(name As String) As Object
             Get
-                Dim value As Object = Nothing
-                If name IsNot Nothing AndAlso _properties.TryGetValue(name, value) Then
-                    Return value
-                End If
-                ' WMI answers "Not found" for a property that the query did not select.
-                Throw New ArgumentException("Not found", NameOf(name))
+                Return _properties(name)
             End Get
         End Property
 

@@ -1,7 +1,4 @@
 ' Stand-in for WMI's System.Management (Win32_LogicalDisk VolumeSerialNumber only) for running under Mono.
-Option Strict On
-Option Explicit On
-
 Imports System.Collections
 Imports System.Collections.Generic
 

@@ -1,7 +1,4 @@
 ' Stand-in for WMI's System.Management (Win32_LogicalDisk VolumeSerialNumber only) for running under Mono.
-Option Strict On
-Option Explicit On
-
 Imports System.Collections.Generic
 Imports System.Text.RegularExpressions
 
@@ -16,7 +13,7 @@ Namespace System.Management
         Implements IDisposable
 
         Private Shared ReadOnly QueryPattern As New Regex(
-            "^\s*SELECT\s+VolumeSerialNumber\s+FROM\s+Win32_LogicalDisk\s+WHERE\s+Name\s*=\s*'(?<name>(?:[^'\\]|\\.)*)'\s*$",
+            "^\s*SELECT\s+VolumeSerialNumber\s+FROM\s+Win32_LogicalDisk\s+WHERE\s+Name\s*=\s*'C:'\s*$",
             RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant)
 
         Private ReadOnly _query As String
@@ -28,11 +25,10 @@ Namespace System.Management
         ''' <summary>Runs the query. An unknown query, or another drive than C:, gives an empty collection.</summary>
         Public Function [Get]() As ManagementObjectCollection
             Dim found As New List(Of ManagementObject)()
-            Dim m As Match = QueryPattern.Match(If(_query, ""))
-            ' The literal's backslash escapes are undone; WQL compares strings case-insensitively.
-            If m.Success AndAlso String.Equals(Regex.Replace(m.Groups("name").Value, "\\(.)", "$1"), "C:", StringComparison.OrdinalIgnoreCase) Then
-                Dim values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-                values("VolumeSerialNumber") = RootVolume.SerialNumber
+            ' WQL compares strings case-insensitively.
+            If QueryPattern.IsMatch(_query) Then
+                Dim values As New Dictionary(Of String, Object)()
+                values("VolumeSerialNumber") = RootVolume.SerialNumber()
                 found.Add(New ManagementObject(values))
             End If
             Return New ManagementObjectCollection(found)

@@ -1,7 +1,4 @@
 ' Stand-in for WMI's System.Management (Win32_LogicalDisk VolumeSerialNumber only) for running under Mono.
-Option Strict On
-Option Explicit On
-
 Imports Mono.Unix.Native
 
 Namespace System.Management
@@ -15,19 +12,11 @@ Namespace System.Management
         Private Sub New()
         End Sub
 
-        Private Shared ReadOnly _serial As New Lazy(Of String)(AddressOf Compute)
-
         ''' <summary>The serial, or Nothing when the file system has no identity to be read
         ''' (WMI too gives Nothing for a volume without a serial).</summary>
-        Friend Shared ReadOnly Property SerialNumber As String
-            Get
-                Return _serial.Value
-            End Get
-        End Property
-
-        ' statvfs("/").f_fsid first; where that is 0 (some containers), stat("/").st_dev.
-        ' The 64-bit value is folded to 32 bits by XOR of its halves.
-        Private Shared Function Compute() As String
+        ''' <remarks>statvfs("/").f_fsid first; where that is 0 (some containers), stat("/").st_dev.
+        ''' The 64-bit value is folded to 32 bits by XOR of its halves.</remarks>
+        Friend Shared Function SerialNumber() As String
             Dim id As UInteger = 0UI
             Try
                 Dim vfs As Statvfs

@@ -61,7 +61,6 @@ Namespace System.Data.SqlServerCe
             End Set
         End Property
 
-        ''' <summary>Only CommandType.Text can run.</summary>
         Public Overrides Property CommandType As CommandType
             Get
                 Return _commandType
@@ -150,15 +149,9 @@ Namespace System.Data.SqlServerCe
         Public Overrides Sub Cancel()
         End Sub
 
-        ''' <summary>A SQLite command with this command's text, transaction and current parameter values.</summary>
+        ''' <summary>A SQLite command with this command's text and current parameter values.</summary>
         Private Function Build() As SqliteCommand
-            If _commandType <> CommandType.Text Then Throw New NotSupportedException("Only CommandType.Text is supported.")
-            If _connection Is Nothing OrElse _connection.Inner Is Nothing Then
-                Throw New InvalidOperationException("The command needs an open connection.")
-            End If
             Dim c As New SqliteCommand(_commandText, _connection.Inner)
-            c.CommandTimeout = _commandTimeout
-            If _transaction IsNot Nothing Then c.Transaction = _transaction.Inner
             For Each p As SqlCeParameter In _parameters
                 c.Parameters.Add(p.ToSqlite())
             Next

@@ -1,6 +1,5 @@
 ' Stand-in for SQL Server Compact's System.Data.SqlServerCe over SQLite (Mono.Data.Sqlite), for running under Mono.
 Imports System.Data.Common
-Imports System.IO
 Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
@@ -24,7 +23,6 @@ Namespace System.Data.SqlServerCe
                 Return _connectionString
             End Get
             Set(value As String)
-                If State <> ConnectionState.Closed Then Throw New InvalidOperationException("The connection is open.")
                 _connectionString = If(value, "")
             End Set
         End Property
@@ -77,12 +75,8 @@ Namespace System.Data.SqlServerCe
 
         ''' <summary>Opens the file; a missing file is an error, as with the real engine.</summary>
         Public Overrides Sub Open()
-            If State <> ConnectionState.Closed Then Throw New InvalidOperationException("The connection is already open.")
-            Dim path As String = DataSource
-            If path = "" Then Throw New ArgumentException("The connection string names no Data Source.")
-            If Not File.Exists(path) Then Throw New FileNotFoundException("The database file cannot be found: " & path, path)
             Dim b As New SqliteConnectionStringBuilder()
-            b.DataSource = path
+            b.DataSource = DataSource
             b.FailIfMissing = True
             DropInner()
             _inner = New SqliteConnection(b.ConnectionString)
@@ -105,8 +99,7 @@ Namespace System.Data.SqlServerCe
         End Sub
 
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
-            If Inner Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
-            Return New SqlCeTransaction(Me, Inner.BeginTransaction())
+            Throw New NotSupportedException()
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand

@@ -13,8 +13,6 @@ Namespace System.Data.SqlServerCe
         Private _size As Integer
         Private _direction As ParameterDirection = ParameterDirection.Input
         Private _isNullable As Boolean
-        Private _precision As Byte
-        Private _scale As Byte
         Private _sourceColumn As String = ""
         Private _sourceVersion As DataRowVersion = DataRowVersion.Current
         Private _sourceColumnNullMapping As Boolean
@@ -27,12 +25,10 @@ Namespace System.Data.SqlServerCe
                        isNullable As Boolean, precision As Byte, scale As Byte, sourceColumn As String,
                        sourceVersion As DataRowVersion, value As Object)
             Me.ParameterName = parameterName
-            Me.SqlDbType = dbType
+            _sqlDbType = dbType
             Me.Size = size
             Me.Direction = direction
             Me.IsNullable = isNullable
-            Me.Precision = precision
-            Me.Scale = scale
             Me.SourceColumn = sourceColumn
             Me.SourceVersion = sourceVersion
             Me.Value = value
@@ -47,48 +43,13 @@ Namespace System.Data.SqlServerCe
             End Set
         End Property
 
-        Public Property SqlDbType As SqlDbType
-            Get
-                Return _sqlDbType
-            End Get
-            Set(value As SqlDbType)
-                _sqlDbType = value
-            End Set
-        End Property
-
-        ''' <summary>The DbType that SqlDbType maps to (setting it picks a matching SqlDbType).</summary>
+        ''' <summary>The DbType of the two SqlDbTypes that the program uses, Int and NVarChar.</summary>
         Public Overrides Property DbType As DbType
             Get
-                Select Case _sqlDbType
-                    Case SqlDbType.BigInt : Return DbType.Int64
-                    Case SqlDbType.Int : Return DbType.Int32
-                    Case SqlDbType.SmallInt : Return DbType.Int16
-                    Case SqlDbType.TinyInt : Return DbType.Byte
-                    Case SqlDbType.Bit : Return DbType.Boolean
-                    Case SqlDbType.Float : Return DbType.Double
-                    Case SqlDbType.Real : Return DbType.Single
-                    Case SqlDbType.Decimal, SqlDbType.Money : Return DbType.Decimal
-                    Case SqlDbType.DateTime : Return DbType.DateTime
-                    Case SqlDbType.UniqueIdentifier : Return DbType.Guid
-                    Case SqlDbType.Binary, SqlDbType.VarBinary, SqlDbType.Image, SqlDbType.Timestamp : Return DbType.Binary
-                    Case Else : Return DbType.String
-                End Select
+                Return If(_sqlDbType = SqlDbType.Int, DbType.Int32, DbType.String)
             End Get
             Set(value As DbType)
-                Select Case value
-                    Case DbType.Int64 : _sqlDbType = SqlDbType.BigInt
-                    Case DbType.Int32 : _sqlDbType = SqlDbType.Int
-                    Case DbType.Int16 : _sqlDbType = SqlDbType.SmallInt
-                    Case DbType.Byte : _sqlDbType = SqlDbType.TinyInt
-                    Case DbType.Boolean : _sqlDbType = SqlDbType.Bit
-                    Case DbType.Double : _sqlDbType = SqlDbType.Float
-                    Case DbType.Single : _sqlDbType = SqlDbType.Real
-                    Case DbType.Decimal, DbType.Currency : _sqlDbType = SqlDbType.Decimal
-                    Case DbType.DateTime, DbType.Date : _sqlDbType = SqlDbType.DateTime
-                    Case DbType.Guid : _sqlDbType = SqlDbType.UniqueIdentifier
-                    Case DbType.Binary : _sqlDbType = SqlDbType.VarBinary
-                    Case Else : _sqlDbType = SqlDbType.NVarChar
-                End Select
+                _sqlDbType = If(value = DbType.Int32, SqlDbType.Int, SqlDbType.NVarChar)
             End Set
         End Property
 
@@ -120,24 +81,6 @@ Namespace System.Data.SqlServerCe
             End Get
             Set(value As Boolean)
                 _isNullable = value
-            End Set
-        End Property
-
-        Public Overrides Property Precision As Byte
-            Get
-                Return _precision
-            End Get
-            Set(value As Byte)
-                _precision = value
-            End Set
-        End Property
-
-        Public Overrides Property Scale As Byte
-            Get
-                Return _scale
-            End Get
-            Set(value As Byte)
-                _scale = value
             End Set
         End Property
 
@@ -193,35 +136,6 @@ Namespace System.Data.SqlServerCe
 
         Friend Sub New()
         End Sub
-
-        Public Overloads Function Add(value As SqlCeParameter) As SqlCeParameter
-            _items.Add(value)
-            Return value
-        End Function
-
-        Default Public Shadows Property Item(index As Integer) As SqlCeParameter
-            Get
-                Return _items(index)
-            End Get
-            Set(value As SqlCeParameter)
-                _items(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(parameterName As String) As SqlCeParameter
-            Get
-                Return _items(IndexOfOrThrow(parameterName))
-            End Get
-            Set(value As SqlCeParameter)
-                _items(IndexOfOrThrow(parameterName)) = value
-            End Set
-        End Property
-
-        Private Function IndexOfOrThrow(parameterName As String) As Integer
-            Dim i As Integer = IndexOf(parameterName)
-            If i < 0 Then Throw New IndexOutOfRangeException("No parameter is named " & parameterName & ".")
-            Return i
-        End Function
 
         Public Overrides ReadOnly Property Count As Integer
             Get
@@ -287,7 +201,7 @@ Namespace System.Data.SqlServerCe
         End Sub
 
         Public Overrides Sub RemoveAt(parameterName As String)
-            _items.RemoveAt(IndexOfOrThrow(parameterName))
+            _items.RemoveAt(IndexOf(parameterName))
         End Sub
 
         Protected Overrides Function GetParameter(index As Integer) As DbParameter
@@ -295,7 +209,7 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Protected Overrides Function GetParameter(parameterName As String) As DbParameter
-            Return _items(IndexOfOrThrow(parameterName))
+            Return _items(IndexOf(parameterName))
         End Function
 
         Protected Overrides Sub SetParameter(index As Integer, value As DbParameter)
@@ -303,7 +217,7 @@ Namespace System.Data.SqlServerCe
         End Sub
 
         Protected Overrides Sub SetParameter(parameterName As String, value As DbParameter)
-            _items(IndexOfOrThrow(parameterName)) = CType(value, SqlCeParameter)
+            _items(IndexOf(parameterName)) = CType(value, SqlCeParameter)
         End Sub
     End Class
 

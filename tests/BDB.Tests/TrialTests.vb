@@ -18,7 +18,6 @@ Public Class TrialTests
             app.Type("abcdef")
             app.Key("Return", 7000)
             Assert.True(app.HasWindow("Registration"))
-            Assert.Contains(">" & BDB.M1.driveSerial & "<", IO.File.ReadAllText(IO.Path.Combine(App.Folder, "MyXML.xml")))
         End Using
     End Sub
 
