@@ -131,9 +131,14 @@ Public Class App
         process.WaitForExit()
     End Sub
 
+    ''' <summary>A window's WIDTH or HEIGHT, as xdotool reports it.</summary>
+    Public Shared Function Geometry(ByVal window As String, ByVal name As String) As Integer
+        Return CInt(Shell("getwindowgeometry --shell " & window).Split(CChar(vbLf)).First(Function(l) l.StartsWith(name & "=")).Substring(name.Length + 1))
+    End Function
+
     ''' <summary>An x near the window's right edge: the country list, and on the SSCC tab the GTIN filter below it.</summary>
     Public Function RightX() As Integer
-        Return CInt(Shell("getwindowgeometry --shell " & Window).Split(CChar(vbLf)).First(Function(l) l.StartsWith("WIDTH=")).Substring(6)) - 200
+        Return Geometry(Window, "WIDTH") - 200
     End Function
 
     ' Places in the main window (x, y from its top-left corner).
