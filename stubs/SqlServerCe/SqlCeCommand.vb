@@ -1,5 +1,6 @@
 ' Stand-in for SQL Server Compact's System.Data.SqlServerCe over SQLite (Mono.Data.Sqlite), for running under Mono.
 Imports System.Data.Common
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
@@ -149,8 +150,15 @@ Namespace System.Data.SqlServerCe
         Public Overrides Sub Cancel()
         End Sub
 
-        ''' <summary>A SQLite command with this command's text and current parameter values.</summary>
+        ''' <summary>
+        ''' A SQLite command with this command's text and current parameter values. An empty
+        ''' delimited identifier ([]) is refused, as SQL Server Compact does; SQLite would take it
+        ''' as a column named "". Quoted strings are read past, so '[]' in one is no name.
+        ''' </summary>
         Private Function Build() As SqliteCommand
+            For Each m As Match In Regex.Matches(_commandText, "'(?:[^']|'')*'|\[(?:[^\]]|\]\])*\]")
+                If m.Value = "[]" Then Throw New DataException("An empty delimited identifier is not valid: " & _commandText)
+            Next
             Dim c As New SqliteCommand(_commandText, _connection.Inner)
             For Each p As SqlCeParameter In _parameters
                 c.Parameters.Add(p.ToSqlite())

@@ -1,7 +1,7 @@
 Public Class SettingsTests
 
     <Fact>
-    Public Sub SettingsAddsAColumnToIdata()
+    Public Sub SettingsAddsANamedColumnToIdataAndRefusesABlankName()
         Using app As New App()
             app.Click(App.SettingsX, App.ToolY, pause:=2500)
             Dim dialog = App.Shell("search --onlyvisible --name ^Settings$").Split(CChar(vbLf)).First()
@@ -10,6 +10,14 @@ Public Class SettingsTests
             app.Type("Pallet No")
             app.Click(380, 365, pause:=2500, inWindow:=dialog)
             Assert.Equal("1", app.Scalar("SELECT COUNT(*) FROM pragma_table_info('idata') WHERE name = 'Pallet No'"))
+            Dim columns = app.Scalar("SELECT COUNT(*) FROM pragma_table_info('idata')")
+            app.Click(172, 365, inWindow:=dialog)
+            app.Key("ctrl+a BackSpace")
+            app.Type("  ")
+            app.Click(380, 365, pause:=2500, inWindow:=dialog)
+            Assert.Equal(columns, app.Scalar("SELECT COUNT(*) FROM pragma_table_info('idata')"))
+            ' The error box is the second window named BDB.
+            Assert.Equal(2, App.Shell("search --onlyvisible --name ^BDB$").Trim().Split(CChar(vbLf)).Length)
         End Using
     End Sub
 
