@@ -40,7 +40,7 @@ Public Class App
         process = Process.Start(info)
         Dim sw = Stopwatch.StartNew()
         Do While sw.ElapsedMilliseconds < 60000 AndAlso Not process.HasExited
-            Window = Shell("search --onlyvisible --name ^BDB$").Trim().Split(CChar(vbLf)).Last()
+            Window = Windows("BDB").LastOrDefault()
             If Window <> "" AndAlso Scalar("SELECT COUNT(*) FROM pocetspusteni") = "1" Then Exit Do
             Thread.Sleep(500)
         Loop
@@ -84,8 +84,13 @@ Public Class App
         Return Shell("-o -selection clipboard", "xclip")
     End Function
 
+    ''' <summary>The visible windows whose name is exactly this one, as xdotool lists them.</summary>
+    Public Shared Function Windows(ByVal name As String) As String()
+        Return Shell("search --onlyvisible --name ""^" & name & "$""").Split(New Char() {CChar(vbLf)}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
     Public Function HasWindow(ByVal name As String) As Boolean
-        Return Shell("search --onlyvisible --name ""^" & name & "$""").Trim() <> ""
+        Return Windows(name).Length > 0
     End Function
 
     Public Sub Sql(ByVal text As String, ParamArray values() As Object)

@@ -7,7 +7,7 @@ Public Class ResizeTests
         Using app As New App()
             App.Shell("windowsize " & app.Window & " 900 600")
             Thread.Sleep(2000)
-            Dim page = App.Shell("search --onlyvisible --name ^Scan$").Trim().Split(CChar(vbLf)).First()
+            Dim page = App.Windows("Scan").First()
             Assert.InRange(App.Geometry(page, "WIDTH"), 800, 900)
             Assert.InRange(App.Geometry(page, "HEIGHT"), 450, 600)
         End Using

@@ -4,7 +4,7 @@ Public Class SettingsTests
     Public Sub SettingsAddsANamedColumnToIdataAndRefusesABlankName()
         Using app As New App()
             app.Click(App.SettingsX, App.ToolY, pause:=2500)
-            Dim dialog = App.Shell("search --onlyvisible --name ^Settings$").Split(CChar(vbLf)).First()
+            Dim dialog = App.Windows("Settings").First()
             app.Click(172, 23, inWindow:=dialog)
             app.Click(172, 365, inWindow:=dialog)
             app.Type("Pallet No")
@@ -17,7 +17,7 @@ Public Class SettingsTests
             app.Click(380, 365, pause:=2500, inWindow:=dialog)
             Assert.Equal(columns, app.Scalar("SELECT COUNT(*) FROM pragma_table_info('idata')"))
             ' The error box is the second window named BDB.
-            Assert.Equal(2, App.Shell("search --onlyvisible --name ^BDB$").Trim().Split(CChar(vbLf)).Length)
+            Assert.Equal(2, App.Windows("BDB").Length)
         End Using
     End Sub
 

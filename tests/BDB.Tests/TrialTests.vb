@@ -9,7 +9,7 @@ Public Class TrialTests
     Public Sub AfterThirtyRunsTheRegistrationFormIsShownAndAMadeUpKeyIsRefused()
         Using app As New App(prepare:=AddressOf ThirtyRuns)
             Assert.True(app.HasWindow("Registration"))
-            Dim form = App.Shell("search --onlyvisible --name ^Registration$").Trim()
+            Dim form = App.Windows("Registration").First()
             App.Shell("mousemove --window " & form & " 200 65 click 1")
             app.Type("T123")
             app.Key("Tab")
