@@ -139,6 +139,11 @@ Partial Public Class Form1
                     ' Exit Try leaves the whole method, so codeboo and Grow are not reset.
                     Exit Try
                 End If
+                ' A record holds only its own fields: the values that the record before set are
+                ' cleared first (every String field of Module1 but the port name com).
+                For Each field As Reflection.FieldInfo In GetType(Module1).GetFields()
+                    If field.FieldType Is GetType(String) AndAlso field.Name <> "com" Then field.SetValue(Nothing, Nothing)
+                Next
                 For Each item As List(Of String) In Grow
                     Dim bnr As String = item(2).ToString
                     Select Case item(0)
@@ -399,30 +404,27 @@ Partial Public Class Form1
                 ' is inserted.
                 If alreadysscc = True Then
                     Dim found As Boolean
-                    Dim rc As Integer
                     For Each datarows As DataRow In Me.DBBarDataSet.idata.Rows
 
-                        If datarows.Item(0).ToString.Equals(sscccode) Then
+                        ' Rows deleted in the grid but not yet saved are skipped.
+                        If datarows.RowState <> DataRowState.Deleted AndAlso datarows.Item(0).ToString.Equals(sscccode) Then
                             If (datarows.Item(1).ToString.Equals(G02)) Then
                                 found = True
-                                rc = 1
 
-                                ' The comparison is by position: the n-th entry in Grow is
-                                ' compared with column n of the row, starting at column 1. It only
-                                ' lines up when Grow order follows the column order.
+                                ' Each scanned value is looked for among the row's values in the
+                                ' form it is stored in: the dates (11, 13, 15, 17, 20) reversed by
+                                ' datumreverrs, the rest as read.
                                 For Each item As List(Of String) In Grow
 
-                                    If item(2).Equals(datarows(rc)) Then
+                                    If Not datarows.ItemArray.Contains(If(New String() {"11", "13", "15", "17", "20"}.Contains(item(0)), datumreverrs(item(2)), item(2))) Then
 
                                         found = False
                                         Exit For
-                                    Else
-                                        rc = rc + 1
                                     End If
                                 Next
 
-                                ' found stays True only when no parsed value equals the column at
-                                ' its position.
+                                ' found stays True only when every scanned value is already stored
+                                ' in the row.
                                 If found = True Then
                                     MsgBox("alreadyinDB")
                                     alreadyinDB = 2
@@ -452,7 +454,7 @@ Partial Public Class Form1
                 If (alreadyinDB = 1) Then
                     For Each datarows As DataRow In Me.DBBarDataSet.idata.Rows
 
-                        If datarows.Item(0).ToString.Equals(sscccode) Then
+                        If datarows.RowState <> DataRowState.Deleted AndAlso datarows.Item(0).ToString.Equals(sscccode) Then
                             If (datarows.Item(1).ToString.Equals(G02)) Then
                                 ' BeginEdit/EndEdit apply all the column changes to the row
                                 ' together.
@@ -597,12 +599,12 @@ Partial Public Class Form1
                         ' controls so Update sends them too.
                         Me.Validate()
                         Me.BindingSource2.EndEdit()
-                        ' A failed Update skips AcceptChanges and is swallowed. The row then keeps
+                        ' A failed Update skips AcceptChanges and is reported. The row then keeps
                         ' its pending changes in the DataSet.
                         Me.IdataTableAdapter1.Update(Me.DBBarDataSet)
                         Me.DBBarDataSet.AcceptChanges()
                     Catch ex1 As Exception
-
+                        MsgBox(ex1.Message)
                     End Try
 
                 ElseIf alreadyinDB = 0 Then
@@ -750,7 +752,7 @@ Partial Public Class Form1
                         codecompletedbool = True
 
                     Catch ex1 As Exception
-
+                        MsgBox(ex1.Message)
                     End Try
 
 

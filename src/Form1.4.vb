@@ -21,9 +21,9 @@ Partial Public Class Form1
 
         i = My.Settings.com
 
-        ' -1 means no saved port. A saved index past the end of the list makes SelectedIndex
-        ' throw.
-        If My.Settings.com > -1 Then
+        ' -1 means no saved port. A saved index past the end of the list (a port since removed)
+        ' selects nothing.
+        If My.Settings.com > -1 AndAlso i < Dialog2.ComboBox1.Items.Count Then
             Dialog2.ComboBox1.SelectedIndex = i
         End If
 
@@ -33,7 +33,7 @@ Partial Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         My.Settings.cb2form1 = ComboBox2.SelectedIndex
-        ' Errors are swallowed so a failed save never blocks closing.
+        ' A failed save is reported but never blocks closing.
         Try
             ' Validate commits the pending cell edit, then EndEdit pushes it to the binding
             ' source, then Update writes it to the database. A later step would miss what an
@@ -42,7 +42,7 @@ Partial Public Class Form1
             Me.BindingSource2.EndEdit()
             Me.IdataTableAdapter1.Update(Me.DBBarDataSet.idata)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -344,6 +344,7 @@ Partial Public Class Form1
             If PrintDialog1.ShowDialog = DialogResult.OK Then
 
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+                PrintDocument1.Print()
 
             End If
         End If
@@ -438,6 +439,8 @@ Partial Public Class Form1
             PoH = 0
             Dim rowCount As Integer
             Dim columnCount As Integer = 0
+            ' The first row that does not fit on this page; every column stops there.
+            Dim nextrow As Integer = dg.Rows.Count
 
 
             e.Graphics.DrawString(CurrentPage, fontA, Brushes.Black, CInt(e.MarginBounds.Width / 2), e.MarginBounds.Bottom)
@@ -488,30 +491,32 @@ Partial Public Class Form1
                         Dim cell As DataGridViewCell = dg.Rows(rowCount).Cells(columnCount)
 
                         cellRect.Y += (Po + ppRowHeightB)
+                        ' A cell that would cross the bottom margin goes to the next page.
+                        If e.MarginBounds.Bottom <= cellRect.Bottom OrElse rowCount >= nextrow Then
+                            nextrow = Math.Min(nextrow, rowCount)
+                            Exit For
+                        End If
                         e.Graphics.DrawRectangle(Pens.Black, cellRect)
                         e.Graphics.DrawString(cell.FormattedValue, fontA, Brushes.Black, cellRect, boundsF)
-
-                        If e.MarginBounds.Bottom <= y + Po Then
-
-
-                            CurrentPage += 1
-
-
-                            e.Graphics.DrawString(CurrentPage, fontA, Brushes.Black, CInt(e.MarginBounds.Width / 2), e.MarginBounds.Bottom)
-                            e.Graphics.DrawString(Date.Now, fontA, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Bottom)
-                            e.HasMorePages = True
-
-                            Return
-
-                        End If
                     Next
                 End If
 
                 columnCount += 1
 
             Next
-        Catch ex As Exception
 
+            ' The next page goes on from the first row left out; after the last page the next print
+            ' starts again from the first row and page.
+            If nextrow < dg.Rows.Count Then
+                y = nextrow
+                CurrentPage += 1
+                e.HasMorePages = True
+            Else
+                y = 0
+                CurrentPage = 0
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -29,8 +29,9 @@ Partial Public Class Form1
             SaveFileDialog1.InitialDirectory = 0
 
 
-            ' Versions above 11.9 are offered .xlsx. Older ones are offered only .xls.
-            If CDbl(APP.VERSION.replace(".", ",")) > 11.9 Then
+            ' Versions above 11.9 are offered .xlsx. Older ones are offered only .xls. Val reads the
+            ' version's decimal point whatever the culture.
+            If Val(APP.VERSION) > 11.9 Then
                 SaveFileDialog1.DefaultExt = ".xlsx"
                 SaveFileDialog1.Filter = "excel files (*.xlsx)|.xlsx|(*.xls)|.xls|All files (*.*)|*.*"
 
@@ -128,7 +129,20 @@ Partial Public Class Form1
             ToolStripProgressBar1.Visible = False
 
         Catch ex As Exception
+            dg.UseWaitCursor = False
+            ToolStripProgressBar1.Visible = False
+            MsgBox(ex.ToString)
+        Finally
+            ' Whatever happened above, the Excel started here is not left running: it is quit
+            ' without prompts. After a save it is already quit and released; a failure of these
+            ' calls is ignored.
+            Try
+                APP.DisplayAlerts = False
+                APP.Quit()
+            Catch quitex As Exception
 
+            End Try
+            releaseobject(APP)
         End Try
 
     End Sub
@@ -306,7 +320,7 @@ Partial Public Class Form1
             Me.CountryTableAdapter.Update(Me.DBBarDataSet.country)
             Me.DBBarDataSet.AcceptChanges()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -407,7 +421,7 @@ Partial Public Class Form1
 
 
                                     Catch ex As Exception
-
+                                        backcolor = Color.White
                                     End Try
                                     If IsNothing(backcolor) Then
                                         backcolor = Color.White

@@ -105,8 +105,11 @@ Partial Public Class Form1
             ' holds only part of a barcode.
             sBuffer.AppendLine(SerialPort1.ReadExisting) ' Append received data to the Buffer 
         ElseIf Dialog2.CheckBox3.CheckState = CheckState.Checked Then
-            ' One byte is stored as its decimal text, e.g. byte 65 becomes "65".
-            sBuffer.AppendLine(CStr(SerialPort1.ReadByte))
+            ' Every byte waiting is stored as its decimal text on a line of its own, e.g. byte 65
+            ' becomes "65".
+            Do
+                sBuffer.AppendLine(CStr(SerialPort1.ReadByte))
+            Loop While SerialPort1.BytesToRead > 0
         End If
         If sBuffer.ToString.Contains(vbCrLf) = True Then 'new line received: process buffer
 
@@ -201,7 +204,7 @@ Partial Public Class Form1
             Timer5.Start()
         Else
             Dim t As String = TextBox1.Text
-            If t.Length > 1 Then
+            If t.Length > 0 Then
                 TextBox1.Text = t.Remove(t.Length - 1)
             End If
         End If

@@ -93,7 +93,7 @@ Module M1
                 Next
                 If Not iscountryset Then
                     Dim found As Integer = Form1.ComboBox2.FindString(system3)
-                    If found > 0 Then
+                    If found > -1 Then
                         Form1.ComboBox2.SelectedIndex = found
                         iscountryset = True
                     End If
@@ -101,7 +101,7 @@ Module M1
 
                 If Not iscountryset Then
                     Dim found As Integer = Form1.ComboBox2.FindString(system4)
-                    If found > 0 Then
+                    If found > -1 Then
                         Form1.ComboBox2.SelectedIndex = found
                     End If
                     Return

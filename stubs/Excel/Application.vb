@@ -25,13 +25,10 @@ Public Class Application
         End Get
     End Property
 
-    ''' <summary>
-    ''' The version as a string with no decimal point, so that it reads as 16 whatever the
-    ''' culture, even after its points are replaced with commas.
-    ''' </summary>
+    ''' <summary>The version, as Excel gives it.</summary>
     Public ReadOnly Property Version As String
         Get
-            Return "16"
+            Return "16.0"
         End Get
     End Property
 

@@ -118,6 +118,13 @@ Public Class App
     Private Declare Function XInternAtom Lib "libX11.so.6" (ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As Long
     Private Declare Function XSendEvent Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As Long, ByVal propagate As Boolean, ByVal mask As Long, ByVal ev As Long()) As Integer
     Private Declare Function XFlush Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+    Private Declare Function XGetImage Lib "libX11.so.6" (ByVal display As IntPtr, ByVal window As Long, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal planes As Long, ByVal format As Integer) As IntPtr
+    Private Declare Function XGetPixel Lib "libX11.so.6" (ByVal image As IntPtr, ByVal x As Integer, ByVal y As Integer) As Long
+
+    ''' <summary>A window's colour (&amp;HRRGGBB) at x, y: one pixel, read as a ZPixmap (2) over all planes.</summary>
+    Public Function Pixel(ByVal window As String, ByVal x As Integer, ByVal y As Integer) As Integer
+        Return CInt(XGetPixel(XGetImage(display, CLng(window), x, y, 1, 1, -1, 2), 0, 0) And &HFFFFFF)
+    End Function
 
     ''' <summary>Closes the main window as a window manager's close button does; true once the program has ended.</summary>
     Public Function Close() As Boolean

@@ -40,10 +40,34 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub PrintShowsThePreview()
-        Using app = DatabaseTabWithOnePallet()
-            app.Click(App.PrintX, App.ToolY, pause:=4000)
+    Public Sub ExcelExportWithoutExcelSaysSo()
+        Dim excel = IO.Path.Combine(App.Folder, "Excel.dll")
+        IO.File.Move(excel, excel & ".away")
+        Try
+            Using app = DatabaseTabWithOnePallet()
+                app.Click(App.ExcelX, App.ToolY, pause:=3000)
+                Assert.True(app.HasWindow("OK"))
+            End Using
+        Finally
+            IO.File.Move(excel & ".away", excel)
+        End Try
+    End Sub
+
+    Private Shared Sub FortyPallets(ByVal app As App)
+        app.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 40) " &
+                "INSERT INTO idata (SSCC, GS1, [Date]) SELECT printf('1234567890123%05d', i), '09501101020917', '15.12.2026 10:00:00' FROM n")
+    End Sub
+
+    <Fact>
+    Public Sub PrintShowsThePreviewOnAsManyPagesAsTheRowsNeed()
+        Using app As New App(prepare:=AddressOf FortyPallets)
+            app.Click(App.DatabaseTabX, App.TabY)
+            app.Click(App.PrintX, App.ToolY, pause:=5000)
             Assert.True(app.HasWindow("Close") AndAlso app.HasWindow("Page"))
+            ' The preview (unnamed, 800 wide) shows its pages one below the other: a second page
+            ' is white where a single page leaves the grey background.
+            Dim preview = App.Shell("search --onlyvisible --maxdepth 1 --name ""^$""").Split(CChar(vbLf)).First(Function(w) w <> "" AndAlso App.Geometry(w, "WIDTH") = 800)
+            Assert.Equal(&HFFFFFF, app.Pixel(preview, 400, 450))
         End Using
     End Sub
 

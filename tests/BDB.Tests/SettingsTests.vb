@@ -22,6 +22,20 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub AStartWithASavedPortThatIsGoneStillOpens()
+        Dim home As String
+        Using app As New App()
+            Assert.True(app.Close())
+            home = app.Home
+        End Using
+        Dim config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).Single()
+        IO.File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(config), "(name=""com"" serializeAs=""String"">\s*<value>)[^<]*", "${1}99"))
+        Using app As New App(home:=home)
+            Assert.True(app.HasWindow("BDB"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AboutOpensAndCloses()
         Using app As New App()
             app.Click(App.AboutX, App.ToolY, pause:=2500)
