@@ -427,7 +427,10 @@ Partial Public Class Form1
                                 ' in the row.
                                 If found = True Then
                                     MsgBox("alreadyinDB")
+                                    ' Like a declined replace, the record is finished, so the next
+                                    ' scan clears the grid.
                                     alreadyinDB = 2
+                                    codecompletedbool = True
 
                                     Exit For
                                 Else

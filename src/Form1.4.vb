@@ -195,10 +195,10 @@ Partial Public Class Form1
                 Dim s As String
                 If ComboBox1.SelectedIndex >= 0 Then
 
-                    ' Uses the combo's index as the idata row index, so ComboBox1 items must be in
-                    ' the same order as idata rows. Column 1 of that row is the key looked up in
-                    ' aliasdic.
-                    s1 = DBBarDataSet.idata.Rows(ComboBox1.SelectedIndex).Item(1)
+                    ' Column 1 of the row the combo shows is the key looked up in aliasdic. The combo
+                    ' leaves out rows deleted but not yet saved, so its index is not an idata row
+                    ' index.
+                    s1 = CType(ComboBox1.SelectedItem, DataRowView).Item(1)
                     s = ""
                     If aliasdic.ContainsKey(s1) Then
                         s = aliasdic(s1)
@@ -206,7 +206,7 @@ Partial Public Class Form1
 
                     For Each r As DataRow In DBBarDataSet.idata.Rows
 
-                        If r("SSCC").Equals(ComboBox1.Text) Then
+                        If r.RowState <> DataRowState.Deleted AndAlso r("SSCC").Equals(ComboBox1.Text) Then
                             Dim arr As New ArrayList
 
                             arr.AddRange(r.ItemArray)
@@ -315,7 +315,7 @@ Partial Public Class Form1
             addDG4aliascollumn()
 
             For Each r As DataRow In DBBarDataSet.idata.Rows
-                If r("Date").ToString.StartsWith(datemoj) Then
+                If r.RowState <> DataRowState.Deleted AndAlso r("Date").ToString.StartsWith(datemoj) Then
                     DataGridView4.Rows.Add(r.ItemArray)
 
                 End If

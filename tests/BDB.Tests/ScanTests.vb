@@ -41,6 +41,9 @@ Public Class ScanTests
             Assert.True(app.HasWindow("OK"))
             Assert.False(app.HasWindow("Yes"))
             Assert.Equal("1", app.Scalar("SELECT COUNT(*) FROM idata"))
+            app.Key("Return")
+            app.Scan("00123456789012345682")
+            Assert.DoesNotContain("123456789012345675", app.CopyGrid())
         End Using
     End Sub
 

@@ -38,6 +38,16 @@ Public Class ViewTests
             Assert.Contains("123456789012345675" & vbTab & "09501101020917" & vbTab, grid)
             Assert.DoesNotContain("123456789012345682", grid)
             Assert.Contains("Milk", grid)
+            ' With the first pallet deleted on the Database tab (saved only at close), the other still lists.
+            app.Click(App.DatabaseTabX, App.TabY)
+            app.Click(20, 118)
+            app.Key("Delete")
+            app.Click(App.SsccTabX, App.TabY)
+            app.Click(150, 96)
+            app.Key("ctrl+a")
+            app.Type("123456789012345682")
+            app.Key("Escape")
+            Assert.Contains("123456789012345682" & vbTab & "04006381333931" & vbTab, app.CopyGrid())
         End Using
     End Sub
 
