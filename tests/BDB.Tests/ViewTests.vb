@@ -10,10 +10,15 @@ Public Class ViewTests
         app.Scan("02095011010209171725013110ABC")
         app.Scan("00" & secondSscc)
         app.Scan("02040063813339311725020110DEF")
+        ChooseSscc(app, "123456789012345675")
+    End Sub
+
+    ''' <summary>Picks a pallet on the SSCC tab by typing its SSCC into the list.</summary>
+    Private Shared Sub ChooseSscc(ByVal app As App, ByVal sscc As String)
         app.Click(App.SsccTabX, App.TabY)
         app.Click(150, 96)
         app.Key("ctrl+a")
-        app.Type("123456789012345675")
+        app.Type(sscc)
         app.Key("Escape")
     End Sub
 
@@ -42,11 +47,7 @@ Public Class ViewTests
             app.Click(App.DatabaseTabX, App.TabY)
             app.Click(20, 118)
             app.Key("Delete")
-            app.Click(App.SsccTabX, App.TabY)
-            app.Click(150, 96)
-            app.Key("ctrl+a")
-            app.Type("123456789012345682")
-            app.Key("Escape")
+            ChooseSscc(app, "123456789012345682")
             Assert.Contains("123456789012345682" & vbTab & "04006381333931" & vbTab, app.CopyGrid())
         End Using
     End Sub
