@@ -78,6 +78,13 @@ Public Class App
         Thread.Sleep(pause)
     End Sub
 
+    ''' <summary>Deletes the first row on the Database tab; the program saves the delete at close.</summary>
+    Public Sub DeleteFirstStoredRow()
+        Click(DatabaseTabX, TabY)
+        Click(20, 118)
+        Key("Delete")
+    End Sub
+
     ''' <summary>The shown grid, as the Copy button puts it on the clipboard.</summary>
     Public Function CopyGrid() As String
         Click(232, 12)

@@ -44,9 +44,7 @@ Public Class ViewTests
             Assert.DoesNotContain("123456789012345682", grid)
             Assert.Contains("Milk", grid)
             ' With the first pallet deleted on the Database tab (saved only at close), the other still lists.
-            app.Click(App.DatabaseTabX, App.TabY)
-            app.Click(20, 118)
-            app.Key("Delete")
+            app.DeleteFirstStoredRow()
             ChooseSscc(app, "123456789012345682")
             Assert.Contains("123456789012345682" & vbTab & "04006381333931" & vbTab, app.CopyGrid())
         End Using
