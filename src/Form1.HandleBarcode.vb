@@ -24,7 +24,7 @@ Partial Public Class Form1
             ' BeginInvoke returns without waiting, so krajina can still be Nothing when it is
             ' written to the row further down.
             If IsNothing(krajina) Then
-                Me.BeginInvoke(New Delega(AddressOf krajinacb2))
+                Me.BeginInvoke(New MethodInvoker(AddressOf krajinacb2))
             End If
             ' The SSCC is taken only while no pallet is open. A second "00" scan before the record
             ' is finished does not replace sscccode, but it is still passed to the grid below.
@@ -53,7 +53,7 @@ Partial Public Class Form1
                     gtinboo = False
                 End If
 
-                DataGridView1.Invoke(New Delegadg1SSCCaddrow(AddressOf data1addsscc))
+                DataGridView1.Invoke(New MethodInvoker(AddressOf data1addsscc))
             Else
                 Dim shortcode As String
                 Dim balance As String
@@ -121,7 +121,7 @@ Partial Public Class Form1
                         restcodebg = balance
                         ' Invoke blocks until data1addcodes has run. It therefore reads codebg and
                         ' restcodebg before the next pass overwrites them.
-                        DataGridView1.Invoke(New Delegadg1addrow(AddressOf data1addcodes))
+                        DataGridView1.Invoke(New MethodInvoker(AddressOf data1addcodes))
 
                     End While
 

@@ -545,7 +545,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         ' BeginInvoke queues the export on the UI thread to run after this click handler returns.
-        Me.BeginInvoke(New delegateh(AddressOf savetoexcel))
+        Me.BeginInvoke(New MethodInvoker(AddressOf savetoexcel))
 
 
     End Sub

@@ -244,7 +244,7 @@ Partial Public Class Form1
     ''' so the callers may clear barcodedecode as soon as this returns.
     ''' </summary>
     Public Sub delegateaddrow()
-        Me.Invoke(New Delega(AddressOf f))
+        Me.Invoke(New MethodInvoker(AddressOf f))
     End Sub
 
     Private Sub data1addsscc()
@@ -308,9 +308,4 @@ Partial Public Class Form1
         M1.Timer2()
     End Sub
 
-    Public Delegate Sub Delega()
-    Public Delegate Sub Delegacb2()
-    Public Delegate Sub Delegadg1SSCCaddrow()
-    Public Delegate Sub Delegadg1addrow()
-    Public Delegate Sub delegateh()
 End Class
