@@ -97,7 +97,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub serialport2_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+    Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Dim sBuffer As New StringBuilder
         If Dialog2.CheckBox3.CheckState = CheckState.Unchecked Then
             ' AppendLine ends the buffer with a line break, so the check below passes for every

@@ -297,10 +297,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handles MouseDown. A right click turns the list into an editable box and shows Button1
-    ''' to store the typed entry.
+    ''' A right click turns the list into an editable box and shows Button1 to store the typed
+    ''' entry.
     ''' </summary>
-    Private Sub ComboBox2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseDown
+    Private Sub ComboBox2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseDown
 
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ComboBox2.DropDownStyle = ComboBoxStyle.Simple
