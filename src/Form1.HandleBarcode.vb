@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' overwrite the matching row, 2 = leave the database unchanged). Every exception is swallowed
     ''' by the outer Catch.
     ''' </summary>
-    Sub f()
+    Sub handlebarcode()
         Try
             ' codecompletedbool marks a finished record, so the grid is cleared only when the next
             ' scan arrives, not straight after saving.

@@ -240,11 +240,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Hands the collected barcodedecode to f() on the UI thread. Invoke waits until f() has run,
-    ''' so the callers may clear barcodedecode as soon as this returns.
+    ''' Hands the collected barcodedecode to handlebarcode() on the UI thread. Invoke waits until
+    ''' handlebarcode() has run, so the callers may clear barcodedecode as soon as this returns.
     ''' </summary>
     Public Sub delegateaddrow()
-        Me.Invoke(New MethodInvoker(AddressOf f))
+        Me.Invoke(New MethodInvoker(AddressOf handlebarcode))
     End Sub
 
     Private Sub data1addsscc()

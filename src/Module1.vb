@@ -540,8 +540,8 @@ Module Module1
 
     ''' <summary>
     ''' One slot per identifier, named with the identifier number as suffix. Each is Nothing until a
-    ''' scan sets it, so readers must handle Nothing as "field not present". Form1.f clears them
-    ''' all before it sets those of the next record.
+    ''' scan sets it, so readers must handle Nothing as "field not present". Form1.handlebarcode
+    ''' clears them all before it sets those of the next record.
     ''' </summary>
     Public G02 As String = Nothing
     Public BN10 As String = Nothing
