@@ -21,7 +21,7 @@ Partial Public Class Form1
     ''' </summary>
     Public path As String = Application.StartupPath
     Dim codeboo As Boolean = False
-    Dim Grow As New List(Of List(Of String))
+    Dim scannedfields As New List(Of List(Of String))
 
 
     Dim gtinboo As Boolean = False

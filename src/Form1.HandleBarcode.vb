@@ -7,10 +7,10 @@ Partial Public Class Form1
     ''' <summary>
     ''' Handles one scanned barcode. A code starting with "00" opens a pallet record: its SSCC is
     ''' kept in sscccode and codeboo is set. Any other code is split into application-identifier
-    ''' fields that collect in Grow. Once codeboo is set and Grow holds fields, the record is
-    ''' inserted, overwritten or skipped according to alreadyinDB (0 = insert a new row, 1 =
-    ''' overwrite the matching row, 2 = leave the database unchanged). Every exception is swallowed
-    ''' by the outer Catch.
+    ''' fields that collect in scannedfields. Once codeboo is set and scannedfields holds fields,
+    ''' the record is inserted, overwritten or skipped according to alreadyinDB (0 = insert a new
+    ''' row, 1 = overwrite the matching row, 2 = leave the database unchanged). Every exception is
+    ''' swallowed by the outer Catch.
     ''' </summary>
     Sub handlebarcode()
         Try
@@ -62,7 +62,7 @@ Partial Public Class Form1
                 Try
                     ' Each pass removes one field (code plus data) from the front until nothing is
                     ' left. An exception anywhere in the loop ends the parse, keeps the fields
-                    ' already in Grow and leaves gtinboo unchanged.
+                    ' already in scannedfields and leaves gtinboo unchanged.
                     While barcodefinal.Length <> 0
 
                         ' Codes are assumed to be two characters unless an entry in listcodes
@@ -114,9 +114,9 @@ Partial Public Class Form1
                         list.Add(shortcode)
                         list.Add(array(shortcode, 0))
                         list.Add(balance)
-                        ' Each Grow entry is {code, name from array(shortcode, 0), value}. The
-                        ' record step below reads item(0) and item(2).
-                        Grow.Add(list)
+                        ' Each scannedfields entry is {code, name from array(shortcode, 0),
+                        ' value}. The record step below reads item(0) and item(2).
+                        scannedfields.Add(list)
                         codebg = shortcode
                         restcodebg = balance
                         ' Invoke blocks until data1addcodes has run. It therefore reads codebg and
@@ -131,12 +131,12 @@ Partial Public Class Form1
 
                 End Try
             End If
-            ' Saving waits until an SSCC is open and at least one field is present. Grow is
+            ' Saving waits until an SSCC is open and at least one field is present. scannedfields is
             ' cleared only after this block, so fields scanned before any SSCC are saved with the
             ' next one.
-            If codeboo = True AndAlso Grow.Count >= 1 Then
-                If Grow(0).Count = 0 Then
-                    ' Exit Try leaves the whole method, so codeboo and Grow are not reset.
+            If codeboo = True AndAlso scannedfields.Count >= 1 Then
+                If scannedfields(0).Count = 0 Then
+                    ' Exit Try leaves the whole method, so codeboo and scannedfields are not reset.
                     Exit Try
                 End If
                 ' A record holds only its own fields: the values that the record before set are
@@ -144,7 +144,7 @@ Partial Public Class Form1
                 For Each field As Reflection.FieldInfo In GetType(Module1).GetFields()
                     If field.FieldType Is GetType(String) AndAlso field.Name <> "com" Then field.SetValue(Nothing, Nothing)
                 Next
-                For Each item As List(Of String) In Grow
+                For Each item As List(Of String) In scannedfields
                     Dim bnr As String = item(2).ToString
                     Select Case item(0)
                         Case "02"
@@ -414,7 +414,7 @@ Partial Public Class Form1
                                 ' Each scanned value is looked for among the row's values in the
                                 ' form it is stored in: the dates (11, 13, 15, 17, 20) reversed by
                                 ' datumreverrs, the rest as read.
-                                For Each item As List(Of String) In Grow
+                                For Each item As List(Of String) In scannedfields
 
                                     If Not datarows.ItemArray.Contains(If(New String() {"11", "13", "15", "17", "20"}.Contains(item(0)), datumreverrs(item(2)), item(2))) Then
 
@@ -772,9 +772,9 @@ Partial Public Class Form1
 
                 End Try
                 ' The pallet is closed and its fields dropped, so the next SSCC scan starts from
-                ' an empty Grow.
+                ' an empty scannedfields.
                 codeboo = False
-                Grow.Clear()
+                scannedfields.Clear()
             End If
 
         Catch ex As Exception
