@@ -8,7 +8,7 @@ Partial Public Class Form1
     ' To accumulate the text.
     Private barcodelist As New List(Of String)()
     Private barcodedecode As New System.Text.StringBuilder()
-    Private fkeypresss As Double = 0
+    Private lastkeypress As Double = 0
     ' M1.s appends the status texts here.
     Public output As New System.Text.StringBuilder()
     Public output2 As New System.Text.StringBuilder()
@@ -33,7 +33,7 @@ Partial Public Class Form1
     Dim CurrentPage As Integer = 1
     Dim y As Integer = 0
     Dim dg As New DataGridView
-    Dim toolti1 As New ToolTip
+    Dim tooltip1 As New ToolTip
 
     Public Sub New()
         InitializeComponent()

@@ -60,7 +60,7 @@ Partial Public Class Form1
 
         ini()
         ini2()
-        toolti1.SetToolTip(ComboBox2, "Add new: Click Mouse right button" & vbCrLf &
+        tooltip1.SetToolTip(ComboBox2, "Add new: Click Mouse right button" & vbCrLf &
         "Delete select item and press delete key")
 
 

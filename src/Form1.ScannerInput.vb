@@ -118,8 +118,8 @@ Partial Public Class Form1
             ' encode characters.
             If strings.Length > 3 Then
 
-                Dim antenastring1 As String = String.Empty
-                Dim antenastring2 As String = String.Empty
+                Dim codepart1 As String = String.Empty
+                Dim codepart2 As String = String.Empty
                 Dim first As Boolean = False
                 For Each it In strings
                     If IsNumeric(it) Then
@@ -129,14 +129,14 @@ Partial Public Class Form1
                         If CInt(it).Equals(0) And Not first Then
                             first = True
                         ElseIf first Then
-                            If antenastring1 = String.Empty Then
-                                antenastring1 = it
+                            If codepart1 = String.Empty Then
+                                codepart1 = it
                             Else
-                                antenastring2 = it
+                                codepart2 = it
                                 first = False
-                                barcodedecode.Append(Chr(CInt(antenastring1 & antenastring2)))
-                                antenastring1 = String.Empty
-                                antenastring2 = String.Empty
+                                barcodedecode.Append(Chr(CInt(codepart1 & codepart2)))
+                                codepart1 = String.Empty
+                                codepart2 = String.Empty
                             End If
                         End If
                     End If
@@ -290,10 +290,10 @@ Partial Public Class Form1
             For Each key As Integer In cisla
                 If (GetAsyncKeyState(key) And &H8000) <> 0 Then
                     buffer &= code(key)
-                    fkeypresss = Environment.TickCount
+                    lastkeypress = Environment.TickCount
                 End If
             Next
-            If buffer <> String.Empty AndAlso Environment.TickCount - fkeypresss > time3 Then
+            If buffer <> String.Empty AndAlso Environment.TickCount - lastkeypress > time3 Then
                 barcodedecode.Clear()
                 barcodedecode.Append(Trim(buffer))
                 buffer = String.Empty
