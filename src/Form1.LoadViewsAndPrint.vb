@@ -351,7 +351,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
-        dgv()
+        pickshowngrid()
 
         Dim sizeTable As Integer
 
@@ -381,7 +381,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub dgv()
+    Private Sub pickshowngrid()
         fontA = dg.DefaultCellStyle.Font
         ' The first visible grid, checked in the order 1, 2, 4, is the one printed.
         If DataGridView1.Visible = True Then
@@ -401,7 +401,7 @@ Partial Public Class Form1
 
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        dgv()
+        pickshowngrid()
 
         Dim s As New StringBuilder
 

@@ -19,10 +19,10 @@ Partial Public Class Form1
 
 
             ' Everything below reads dg, so it must refer to a grid after this call.
-            dgv()
+            pickshowngrid()
             Dim tx = New StringBuilder
 
-            Dim iii As Integer = 0
+            Dim progress As Integer = 0
             Dim i As Integer = 1
             SaveFileDialog1.FileName = "Barcode" & Format(Date.Now, "dd_MM_yyyy_hh_mm_ss ")
             SaveFileDialog1.Filter = "excel files (*.xlsx)|.xlsx|(*.xls)|.xls|All files (*.*)|*.*"
@@ -43,8 +43,8 @@ Partial Public Class Form1
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim f As String = SaveFileDialog1.FileName
 
-                ' The maximum counts hidden columns too, because iii advances once per grid column
-                ' whether or not it is exported.
+                ' The maximum counts hidden columns too, because progress advances once per grid
+                ' column whether or not it is exported.
                 ToolStripProgressBar1.Maximum = dg.Columns.Count * dg.Rows.Count
 
                 ToolStripProgressBar1.Visible = True
@@ -56,7 +56,7 @@ Partial Public Class Form1
                 ' the loop blocks the UI thread.
                 Threading.Thread.Sleep(100)
 
-                iii = 0
+                progress = 0
                 ' For a hidden grid nothing is written, but the empty workbook is still saved and
                 ' opened.
                 If dg.Visible Then
@@ -64,9 +64,9 @@ Partial Public Class Form1
                     For intRow As Integer = 0 To dg.RowCount - 1
                         i = 0
                         For Each column As DataGridViewColumn In dg.Columns
-                            iii = iii + 1
+                            progress = progress + 1
                             Try
-                                ToolStripProgressBar1.Value = iii
+                                ToolStripProgressBar1.Value = progress
                             Catch ex As Exception
 
                             End Try
@@ -149,7 +149,7 @@ Partial Public Class Form1
     Private Sub CopyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton.Click
 
         Dim rrr = New Text.StringBuilder
-        dgv()
+        pickshowngrid()
         Dim ts = New Text.StringBuilder
         If dg.Visible Then
 
@@ -178,7 +178,7 @@ Partial Public Class Form1
 
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
 
-        dgv()
+        pickshowngrid()
         Dim ts = New Text.StringBuilder
         For Each column As DataGridViewColumn In dg.Columns
             ts.Append(column.HeaderText & vbTab)
@@ -360,7 +360,7 @@ Partial Public Class Form1
         Dim aliast As String = "alias1"
         Dim backcolor As Color
 
-        dgv()
+        pickshowngrid()
 
         Try
             ' The cloned column shares the type and settings of DataGridView4's first column.
