@@ -37,16 +37,17 @@ Module Module1
     ''' </summary>
     Public listconversotioncodes As String() = New String() {"310", "311", "312", "313", "314", "315", "316", "317", "318", "319", "320", "321", "322", "323", "324", "325", "326", "327", "328", "329", "330", "331", "332", "333", "334", "335", "336", "340", "341", "342", "343", "344", "345", "346", "347", "348", "349", "350", "351", "352", "353", "354", "355", "356", "357", "360", "361", "362", "363", "364", "365", "366", "367", "368", "369", "390", "391", "392", "393"}
     ''' <summary>
-    ''' Only indices 96 to 105 are given values, by ini2. All lower indices stay at the Integer
-    ''' default of 0, which makes an unset index indistinguishable from one mapped to 0.
+    ''' Only the numpad key codes (Keys.NumPad0 to Keys.NumPad9, 96 to 105) are given values, by
+    ''' ini2. All lower indices stay at the Integer default of 0, which makes an unset index
+    ''' indistinguishable from one mapped to 0.
     ''' </summary>
-    Public code(105) As Integer
+    Public code(Keys.NumPad9) As Integer
     Public time3 As Integer = 100
     ''' <summary>
     ''' Lists the same indices that ini2 fills, in order, so code(cisla(i)) = i. For example,
-    ''' code(cisla(3)) = code(99) = 3.
+    ''' code(cisla(3)) = code(Keys.NumPad3) = 3.
     ''' </summary>
-    Public cisla() As Integer = {96, 97, 98, 99, 100, 101, 102, 103, 104, 105}
+    Public cisla() As Integer = {Keys.NumPad0, Keys.NumPad1, Keys.NumPad2, Keys.NumPad3, Keys.NumPad4, Keys.NumPad5, Keys.NumPad6, Keys.NumPad7, Keys.NumPad8, Keys.NumPad9}
 
     ''' <summary>
     ''' Picks the input mode from the window state. A minimised form cannot hold keyboard focus, so
@@ -525,16 +526,16 @@ Module Module1
     ''' </summary>
     Sub ini2()
 
-        code(96) = 0
-        code(97) = 1
-        code(98) = 2
-        code(99) = 3
-        code(100) = 4
-        code(101) = 5
-        code(102) = 6
-        code(103) = 7
-        code(104) = 8
-        code(105) = 9
+        code(Keys.NumPad0) = 0
+        code(Keys.NumPad1) = 1
+        code(Keys.NumPad2) = 2
+        code(Keys.NumPad3) = 3
+        code(Keys.NumPad4) = 4
+        code(Keys.NumPad5) = 5
+        code(Keys.NumPad6) = 6
+        code(Keys.NumPad7) = 7
+        code(Keys.NumPad8) = 8
+        code(Keys.NumPad9) = 9
 
     End Sub
 
