@@ -92,7 +92,7 @@ Partial Public Class Form1
                         Next
 
                     Next
-                    worksheet.UsedRange.Borders.Weight = 2 ' for set full borders
+                    worksheet.UsedRange.Borders.Weight = xlThin ' for set full borders
 
                 End If
                 Try

@@ -652,7 +652,7 @@ Partial Public Class Form1
     ''' A Const is folded in at compile time and passed as a plain Integer. Nothing checks it
     ''' against what the receiving late-bound member expects.
     ''' </summary>
-    Const xlThick As Integer = 2
+    Const xlThin As Integer = 2
     Dim mousepos As String
     ''' <summary>
     ''' Double fields start at 0, so a difference taken before both have been set measures from 0,
