@@ -163,10 +163,9 @@ Partial Public Class Form1
 
         ' The name check keeps repeated calls from adding the column twice.
         If Not DataGridView4.Columns.Contains("alias") Then
-            Dim w As New DataGridViewColumn
             ' Cloning column 0 keeps the same cell template. The grid needs at least one column
             ' here.
-            w = DataGridView4.Columns.Item(0).Clone
+            Dim w As DataGridViewColumn = DataGridView4.Columns.Item(0).Clone
 
             With w
                 .Name = "alias"
@@ -484,8 +483,7 @@ Partial Public Class Form1
                     e.Graphics.DrawString(col.HeaderText, fontA, Brushes.Black, MR, boundsF)
                     PoL += colWidth
 
-                    Dim cellRect As New Rectangle()
-                    cellRect = MR
+                    Dim cellRect As Rectangle = MR
 
                     For rowCount = y To dg.Rows.Count - 1
                         Dim cell As DataGridViewCell = dg.Rows(rowCount).Cells(columnCount)

@@ -28,9 +28,8 @@ Partial Public Class Form1
                     If DataGridView2.Columns.Contains(textformater) Then
                         DataGridView2.Columns.Item(textformater).Visible = True
                     ElseIf DataGridView2.Columns.Count > 0 Then
-                        Dim c As New DataGridViewColumn
                         ' Cloning column 0 keeps its cell type and style for the new column.
-                        c = CType(DataGridView2.Columns(0).Clone(), DataGridViewColumn)
+                        Dim c As DataGridViewColumn = CType(DataGridView2.Columns(0).Clone(), DataGridViewColumn)
                         With c
                             .Name = textformater
                             .HeaderText = itemdt.ColumnName
@@ -170,7 +169,7 @@ Partial Public Class Form1
                 Me.ActiveControl = Me.TextBox1
                 Timer4.Stop()
                 Timer4.Enabled = False
-                If CBool(TextBox1.Focused) = True Then
+                If TextBox1.Focused = True Then
                     Me.RadioButton1.Checked = True
                 Else
                     Me.RadioButton1.Checked = False

@@ -20,7 +20,6 @@ Partial Public Class Form1
 
             ' Everything below reads dg, so it must refer to a grid after this call.
             pickshowngrid()
-            Dim tx = New StringBuilder
 
             Dim progress As Integer = 0
             Dim i As Integer = 1
@@ -41,7 +40,6 @@ Partial Public Class Form1
             End If
 
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim f As String = SaveFileDialog1.FileName
 
                 ' The maximum counts hidden columns too, because progress advances once per grid
                 ' column whether or not it is exported.
@@ -148,21 +146,16 @@ Partial Public Class Form1
     End Sub
     Private Sub CopyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton.Click
 
-        Dim rrr = New Text.StringBuilder
         pickshowngrid()
         Dim ts = New Text.StringBuilder
         If dg.Visible Then
 
-            Dim acs As Integer = 0
             ' Hidden columns are included here, unlike in the Excel export.
             For Each column As System.Windows.Forms.DataGridViewColumn In dg.Columns
-                acs = acs + 1
                 ts.Append(column.HeaderText & vbTab)
             Next
-            Dim b As Integer = 0
             ts.Append(vbCrLf)
             For Each r As DataGridViewRow In dg.Rows
-                b = b + 1
                 For i As Integer = 0 To r.Cells.Count - 1
 
                     ts.Append(Convert.ToString(r.Cells(i).Value) & vbTab)
@@ -253,8 +246,7 @@ Partial Public Class Form1
 
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim fn As String = OpenFileDialog1.FileName
-                Dim ok As Boolean = My.Computer.FileSystem.FileExists(fn)
-                If ok = True Then
+                If My.Computer.FileSystem.FileExists(fn) Then
                     If OpenFileDialog1.FileName.EndsWith("rtf") Then
                         ' Files saved as .rtf hold plain tab-separated text, so they are loaded as
                         ' plain text.
@@ -366,8 +358,7 @@ Partial Public Class Form1
             ' The cloned column shares the type and settings of DataGridView4's first column.
             ' DisplayIndex 0 shows it leftmost.
             If DataGridView2.Columns.Contains("alias1") = False Then
-                Dim cc As New DataGridViewColumn
-                cc = DataGridView4.Columns.Item(0).Clone
+                Dim cc As DataGridViewColumn = DataGridView4.Columns.Item(0).Clone
                 With cc
                     .Name = "alias1"
                     .HeaderText = "alias"
