@@ -402,10 +402,8 @@ Partial Public Class Form1
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         pickshowngrid()
 
-        Dim s As New StringBuilder
-
         Dim ppRowHeightB As Single
-        Dim Po, PoL, PoH As Int32
+        Dim Po, PoL As Int32
         Dim p As PointF
         Dim rowHeight, colWidth As Integer
 
@@ -419,14 +417,12 @@ Partial Public Class Form1
 
             Dim sx As Integer
             Dim ssx As Single = e.MarginBounds.Left
-            Dim sy As Integer
             Dim ssy As Single = e.MarginBounds.Top
 
 
             ' The DPI comes from the form's screen graphics, not from the printer.
             Dim g As Graphics = CreateGraphics()
             sx = CInt(g.DpiX)
-            sy = CInt(g.DpiY)
             g.Dispose()
 
             ' Scales 1 pixel at 96 DPI to the screen DPI. At 120 DPI this gives 1.25, and the
@@ -435,7 +431,6 @@ Partial Public Class Form1
             ppRowHeightB = 1 * (10 * (sx / 96)) ' Border size
 
             PoL = 0
-            PoH = 0
             Dim rowCount As Integer
             Dim columnCount As Integer = 0
             ' The first row that does not fit on this page; every column stops there.
