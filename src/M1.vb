@@ -73,18 +73,18 @@ Module M1
             If My.Settings.cb2form1 = 0 Then
                 Dim yoursystem As String = My.Computer.Info.InstalledUICulture.EnglishName
 
-                Dim system2() As String
-                system2 = Split(yoursystem, "(")
-                Dim system3 As String = Trim(system2(0))
+                Dim cultureparts() As String
+                cultureparts = Split(yoursystem, "(")
+                Dim language As String = Trim(cultureparts(0))
 
-                Dim system4 As String = Trim(system2(1).Replace(")", ""))
+                Dim region As String = Trim(cultureparts(1).Replace(")", ""))
 
                 Dim selectedcountry As String
                 Dim iscountryset As Boolean = False
 
                 For i As Integer = 0 To (Form1.DBBarDataSet.country.Rows.Count - 1)
                     selectedcountry = Form1.DBBarDataSet.country.Rows(i).Item(0).ToString()
-                    If yoursystem.Contains(selectedcountry) Or selectedcountry.Contains(system4) Or selectedcountry.Contains(system3) Then
+                    If yoursystem.Contains(selectedcountry) Or selectedcountry.Contains(region) Or selectedcountry.Contains(language) Then
                         Form1.ComboBox2.SelectedIndex = i
                         iscountryset = True
                         Exit For
@@ -92,7 +92,7 @@ Module M1
 
                 Next
                 If Not iscountryset Then
-                    Dim found As Integer = Form1.ComboBox2.FindString(system3)
+                    Dim found As Integer = Form1.ComboBox2.FindString(language)
                     If found > -1 Then
                         Form1.ComboBox2.SelectedIndex = found
                         iscountryset = True
@@ -100,7 +100,7 @@ Module M1
                 End If
 
                 If Not iscountryset Then
-                    Dim found As Integer = Form1.ComboBox2.FindString(system4)
+                    Dim found As Integer = Form1.ComboBox2.FindString(region)
                     If found > -1 Then
                         Form1.ComboBox2.SelectedIndex = found
                     End If
